@@ -1,0 +1,54 @@
+Partial Class LedgerPanel
+    Inherits AccWin.AccTools.BaseForm
+
+    Friend WithEvents Label13 As System.Windows.Forms.Label
+    Friend WithEvents pnlByDocNoFrom As System.Windows.Forms.Panel
+    Friend WithEvents Label14 As System.Windows.Forms.Label
+    Friend WithEvents Label15 As System.Windows.Forms.Label
+    Friend WithEvents pnlByDateFrom As System.Windows.Forms.Panel
+    Friend WithEvents Label16 As System.Windows.Forms.Label
+    Friend WithEvents tpUnit As System.Windows.Forms.TabPage
+    Friend WithEvents Label17 As System.Windows.Forms.Label
+    Friend WithEvents tpCostCenter As System.Windows.Forms.TabPage
+    Friend WithEvents pnlProjectTo As System.Windows.Forms.Panel
+    Friend WithEvents lblProjectTo As System.Windows.Forms.Label
+    Friend WithEvents pnlProjectFrom As System.Windows.Forms.Panel
+    Friend WithEvents lblProjectFrom As System.Windows.Forms.Label
+    Friend WithEvents pnlCostCenterTo As System.Windows.Forms.Panel
+    Friend WithEvents lblCostCenterTo As System.Windows.Forms.Label
+    Friend WithEvents pnlCostCenterFrom As System.Windows.Forms.Panel
+    Friend WithEvents lblCostCenterFrom As System.Windows.Forms.Label
+    Friend WithEvents Label18 As System.Windows.Forms.Label
+    Friend WithEvents pnlByEnddate As System.Windows.Forms.Panel
+    Friend WithEvents Label19 As System.Windows.Forms.Label
+    Public WithEvents rbByEndDate As System.Windows.Forms.RadioButton
+    Public WithEvents rbByDocNo As System.Windows.Forms.RadioButton
+    Public WithEvents rbByDate As System.Windows.Forms.RadioButton
+    Public WithEvents rbByAll As System.Windows.Forms.RadioButton
+    Friend WithEvents pnlKeys As System.Windows.Forms.Panel
+    Friend WithEvents btnPrint As System.Windows.Forms.Button
+    Public WithEvents btnShow As System.Windows.Forms.Button
+    Friend WithEvents btnCancel As System.Windows.Forms.Button
+    Public WithEvents acCostCenterFrom As AccWin.AccTools.AccAccountFull
+    Public WithEvents acCostCenterTo As AccWin.AccTools.AccAccountFull
+    Public WithEvents acProjectFrom As AccWin.AccTools.AccAccountFull
+    Public WithEvents acProjectTo As AccWin.AccTools.AccAccountFull
+    Friend WithEvents pnlProjectOption As System.Windows.Forms.Panel
+    Public WithEvents rbProjectNaDar As System.Windows.Forms.RadioButton
+    Public WithEvents rbProjectDar As System.Windows.Forms.RadioButton
+    Public WithEvents rbProjectRange As System.Windows.Forms.RadioButton
+    Friend WithEvents pnlCostCenterOption As System.Windows.Forms.Panel
+    Public WithEvents rbCostCenterNaDar As System.Windows.Forms.RadioButton
+    Public WithEvents rbCostCenterDar As System.Windows.Forms.RadioButton
+    Public WithEvents rbCostCenterRange As System.Windows.Forms.RadioButton
+    Friend WithEvents cbStandardBooks As System.Windows.Forms.CheckBox
+    Friend WithEvents pnlBriefByDate As System.Windows.Forms.Panel
+    Friend WithEvents Label2 As System.Windows.Forms.Label
+    Public WithEvents txtBriefByDateDays As FenletorLib.azNumericUpDown
+    Friend WithEvents Label1 As System.Windows.Forms.Label
+    Friend WithEvents pnlBy As System.Windows.Forms.Panel
+    Friend WithEvents pnlByAll As System.Windows.Forms.Panel
+    Friend WithEvents pnlTop As System.Windows.Forms.Panel
+    Friend WithEvents cbFullAccount As System.Windows.Forms.CheckBox
+    Friend WithEvents daDocumentGoods As System.Data.SqlClient.SqlDataAdapter
+End Class
