@@ -23,10 +23,10 @@ Public Class AccountInfo
     Public Overloads Sub ShowDialog(ByVal TotalID As Long, ByVal ControlID As Long, _
    ByVal DetailID1 As Long, ByVal DetailID2 As Long, ByVal GoodsTotalID As Long, _
    ByVal GoodsControlID As Long, ByVal GoodsDetailID1 As Long, ByVal GoodsDetailID2 As Long, ByVal DocIDs As String)
-        ' Each array is declared with two slots, so the array overload below runs the query twice.
-        ' Any slot not set here stays 0.
-        Dim tt(1), cc(1), dd1(1), dd2(1) As Long
-        tt(0) = TotalID : cc(1) = ControlID : dd1(1) = DetailID1 : dd2(1) = DetailID2
+        ' Each array holds the one account in its single slot, so the array overload below runs
+        ' the query once.
+        Dim tt(0), cc(0), dd1(0), dd2(0) As Long
+        tt(0) = TotalID : cc(0) = ControlID : dd1(0) = DetailID1 : dd2(0) = DetailID2
         ShowDialog(tt, cc, dd1, dd2, GoodsTotalID, GoodsControlID, GoodsDetailID1, GoodsDetailID2, DocIDs)
     End Sub
     ''' <summary>

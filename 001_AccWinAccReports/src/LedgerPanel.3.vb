@@ -49,7 +49,7 @@ Partial Public Class LedgerPanel
             acAccountTo.Visible = False
             Me.Height = 520
         Else
-            Me.Width = 57
+            Me.Width = 700
         End If
         acAccount.Enabled = True
         acAccountTo.Enabled = True
@@ -62,32 +62,32 @@ Partial Public Class LedgerPanel
         ' Reports is a bitmask with two bits per book type: the lower bit allows Show and the next
         ' bit allows Print. DK uses 1/2, DM 4/8, DT 16/32, DTT 64/128 and DRoz 256/512.
         Select Case Me._Type
-            Case AccTools.AccTypes.BookType.DK
+            Case AccTools.AccTypes.BookType.RootLedger
                 btnPrint.Enabled = ((CLng(AccTools.PublicValues.CurUser.Access.Reports) And 2) > 0)
                 btnShow.Enabled = ((CLng(AccTools.PublicValues.CurUser.Access.Reports) And 1) > 0)
                 Me.Text = "  تهیه دفتر كل"
                 ' SelectionLevel follows the book type: 1 for DK up to 4 for DTT.
                 acAccount.SelectionLevel = 1
                 acAccountTo.SelectionLevel = 1
-            Case AccTools.AccTypes.BookType.DM
+            Case AccTools.AccTypes.BookType.CommonLedger
                 btnPrint.Enabled = ((CLng(AccTools.PublicValues.CurUser.Access.Reports) And 8) > 0)
                 btnShow.Enabled = ((CLng(AccTools.PublicValues.CurUser.Access.Reports) And 4) > 0)
                 Me.Text = "  تهیه دفتر معین"
                 acAccount.SelectionLevel = 2
                 acAccountTo.SelectionLevel = 2
-            Case AccTools.AccTypes.BookType.DT
+            Case AccTools.AccTypes.BookType.DetailedLedger
                 btnPrint.Enabled = ((CLng(AccTools.PublicValues.CurUser.Access.Reports) And 32) > 0)
                 btnShow.Enabled = ((CLng(AccTools.PublicValues.CurUser.Access.Reports) And 16) > 0)
                 Me.Text = "  تهیه دفتر تفصیلی"
                 acAccount.SelectionLevel = 3
                 acAccountTo.SelectionLevel = 3
-            Case AccTools.AccTypes.BookType.DTT
+            Case AccTools.AccTypes.BookType.DoubleDetailedLedger
                 btnPrint.Enabled = ((CLng(AccTools.PublicValues.CurUser.Access.Reports) And 128) > 0)
                 btnShow.Enabled = ((CLng(AccTools.PublicValues.CurUser.Access.Reports) And 64) > 0)
                 Me.Text = "  تهیه دفتر تفصیلی در تفصیلی"
                 acAccount.SelectionLevel = 4
                 acAccountTo.SelectionLevel = 4
-            Case AccTools.AccTypes.BookType.DRoz
+            Case AccTools.AccTypes.BookType.JounalLedger
                 btnPrint.Enabled = ((CLng(AccTools.PublicValues.CurUser.Access.Reports) And 512) > 0)
                 btnShow.Enabled = ((CLng(AccTools.PublicValues.CurUser.Access.Reports) And 256) > 0)
                 Me.Text = "  تهیه دفتر روزنامه"
@@ -151,18 +151,18 @@ Partial Public Class LedgerPanel
                 AccTools.SharedData.dsoAccounts.AccList.DefaultView.RowFilter = " Code >= '" & acAccount.SelectedRow("Code") & "' AND Code <= '" & acAccountTo.SelectedRow("Code") & "'"
 
                 Select Case _Type
-                    Case AccTools.AccTypes.BookType.DK
+                    Case AccTools.AccTypes.BookType.RootLedger
                         ' These conditions keep only accounts of the book's own level. DK rows
                         ' have ControlID=0 and DTT rows have DetailID2>0.
                         AccTools.SharedData.dsoAccounts.AccList.DefaultView.RowFilter &= " AND ControlID=0 "
 
-                    Case AccTools.AccTypes.BookType.DM
+                    Case AccTools.AccTypes.BookType.CommonLedger
                         AccTools.SharedData.dsoAccounts.AccList.DefaultView.RowFilter &= " AND ControlID>0 AND DetailID1=0"
 
-                    Case AccTools.AccTypes.BookType.DT
+                    Case AccTools.AccTypes.BookType.DetailedLedger
                         AccTools.SharedData.dsoAccounts.AccList.DefaultView.RowFilter &= " AND DetailID1>0 AND DetailID2=0"
 
-                    Case AccTools.AccTypes.BookType.DTT
+                    Case AccTools.AccTypes.BookType.DoubleDetailedLedger
                         AccTools.SharedData.dsoAccounts.AccList.DefaultView.RowFilter &= " AND DetailID2>0"
 
                 End Select
@@ -187,7 +187,7 @@ Partial Public Class LedgerPanel
         ' With more than one account in AccForm, those accounts build the filter and UseRow is not
         ' used.
         Select Case _Type
-            Case AccTools.AccTypes.BookType.DK
+            Case AccTools.AccTypes.BookType.RootLedger
                 If rbTypeNormal.Checked Then
                     If AccForm.Count > 1 Then
                         ' "1=0" lets every selected account be added as " OR ...". If no picker
@@ -217,7 +217,7 @@ Partial Public Class LedgerPanel
                         If UseRow IsNot Nothing Then Filter1 &= " AND TotalID=" & UseRow("ID")
                     End If
                 End If
-            Case AccTools.AccTypes.BookType.DM
+            Case AccTools.AccTypes.BookType.CommonLedger
                 If rbTypeNormal.Checked Then
                     If AccForm.Count > 1 Then
                         Filter1 &= " AND (1=0"
@@ -246,7 +246,7 @@ Partial Public Class LedgerPanel
                         If UseRow IsNot Nothing Then Filter1 &= " AND ControlID=" & UseRow("ID")
                     End If
                 End If
-            Case AccTools.AccTypes.BookType.DT
+            Case AccTools.AccTypes.BookType.DetailedLedger
                 If rbTypeNormal.Checked Then
                     If AccForm.Count > 1 Then
                         Filter1 &= " AND (1=0"
@@ -285,7 +285,7 @@ Partial Public Class LedgerPanel
                         If UseRow IsNot Nothing Then Filter1 &= " AND DetailID1=" & UseRow("ID")
                     End If
                 End If
-            Case AccTools.AccTypes.BookType.DTT
+            Case AccTools.AccTypes.BookType.DoubleDetailedLedger
                 If rbTypeNormal.Checked Then
                     If AccForm.Count > 1 Then
                         Filter1 &= " AND (1=0"
@@ -325,7 +325,7 @@ Partial Public Class LedgerPanel
                         If UseRow IsNot Nothing Then Filter1 &= " AND DetailID2=" & UseRow("ID")
                     End If
                 End If
-            Case AccTools.AccTypes.BookType.DRoz
+            Case AccTools.AccTypes.BookType.JounalLedger
                 ' The journal book takes every row with ID>0 and no account condition.
                 Filter1 &= " AND ID>0 "
         End Select

@@ -28,13 +28,13 @@ Partial Public Class LedgerPanel
                 dsoAcc.AccList.DefaultView.Sort = "Code"
                 dsoAcc.AccList.DefaultView.RowFilter = " Code >= '" & acAccount.SelectedRow("Code") & "' AND Code <= '" & acAccountTo.SelectedRow("Code") & "'"
                 Select Case Type
-                    Case AccTypes.BookType.Normal
+                    Case AccTypes.BookType.RootLedger
                         dsoAcc.AccList.DefaultView.RowFilter &= " AND ControlID=0 "
-                    Case AccTypes.BookType.General
+                    Case AccTypes.BookType.CommonLedger
                         dsoAcc.AccList.DefaultView.RowFilter &= " AND ControlID>0 AND DetailID1=0"
-                    Case AccTypes.BookType.Detail
+                    Case AccTypes.BookType.DetailedLedger
                         dsoAcc.AccList.DefaultView.RowFilter &= " AND DetailID1>0 AND DetailID2=0"
-                    Case AccTypes.BookType.DetailDetail
+                    Case AccTypes.BookType.DoubleDetailedLedger
                         dsoAcc.AccList.DefaultView.RowFilter &= " AND DetailID2>0"
                 End Select
                 ' An empty range leaves DoNext False, so the single-account branch below runs with
@@ -66,7 +66,7 @@ Partial Public Class LedgerPanel
         End If
 
         Select Case Type
-            Case AccTypes.BookType.Normal
+            Case AccTypes.BookType.RootLedger
                 If rbTypeNormal.Checked Then
                     If AccForm.Count > 1 Then
                         ' Seeding with 1=0 lets every selected account add an " OR ..." term. If
@@ -107,7 +107,7 @@ Partial Public Class LedgerPanel
                         End If
                     End If
                 End If
-            Case AccTypes.BookType.General
+            Case AccTypes.BookType.CommonLedger
                 If rbTypeNormal.Checked Then
                     If AccForm.Count > 1 Then
                         Filter1 &= " AND (1=0"
@@ -143,7 +143,7 @@ Partial Public Class LedgerPanel
                         End If
                     End If
                 End If
-            Case AccTypes.BookType.Detail
+            Case AccTypes.BookType.DetailedLedger
                 If rbTypeNormal.Checked Then
                     If AccForm.Count > 1 Then
                         Filter1 &= " AND (1=0"
@@ -179,7 +179,7 @@ Partial Public Class LedgerPanel
                         End If
                     End If
                 End If
-            Case AccTypes.BookType.DetailDetail
+            Case AccTypes.BookType.DoubleDetailedLedger
                 If rbTypeNormal.Checked Then
                     If AccForm.Count > 1 Then
                         Filter1 &= " AND (1=0"
@@ -216,7 +216,7 @@ Partial Public Class LedgerPanel
                     End If
                 End If
             ' The journal book takes no account term, only ID>0.
-            Case AccTypes.BookType.Journal
+            Case AccTypes.BookType.JounalLedger
                 Filter1 &= " AND ID>0 "
         End Select
         If acGoodsType.Enabled AndAlso acGoodsType.SelectedRow IsNot Nothing Then
@@ -441,7 +441,7 @@ Partial Public Class LedgerPanel
         ' Journal format comes from JournalFactorNumShow: 1 gives the standard layout, 2 gives the
         ' factor layout and 3 asks the user, where Yes means factor. Any other value, or
         ' UseCombinedReports being set, keeps the standard layout.
-        If Type = AccTypes.BookType.Journal Then
+        If Type = AccTypes.BookType.JounalLedger Then
             If Not AccToolsSettings.UseCombinedReports Then
                 Select Case SharedData.AppConfig.Global.JournalFactorNumShow
                     Case 1

@@ -31,13 +31,13 @@ Partial Public Class LedgerPanel
                 SharedData.dsoAccounts.AccList.DefaultView.Sort = "Code"
                 SharedData.dsoAccounts.AccList.DefaultView.RowFilter = " Code >= '" & acAccount.SelectedRow.Item("Code") & "' AND Code <= '" & acAccountTo.SelectedRow.Item("Code") & "'"
                 Select Case Type
-                    Case AccTools.AccTypes.BookType.Group
+                    Case AccTools.AccTypes.BookType.RootLedger
                         SharedData.dsoAccounts.AccList.DefaultView.RowFilter &= " AND ControlID=0 "
-                    Case AccTools.AccTypes.BookType.Control
+                    Case AccTools.AccTypes.BookType.CommonLedger
                         SharedData.dsoAccounts.AccList.DefaultView.RowFilter &= " AND ControlID>0 AND DetailID1=0"
-                    Case AccTools.AccTypes.BookType.Detail1
+                    Case AccTools.AccTypes.BookType.DetailedLedger
                         SharedData.dsoAccounts.AccList.DefaultView.RowFilter &= " AND DetailID1>0 AND DetailID2=0"
-                    Case AccTools.AccTypes.BookType.Detail2
+                    Case AccTools.AccTypes.BookType.DoubleDetailedLedger
                         SharedData.dsoAccounts.AccList.DefaultView.RowFilter &= " AND DetailID2>0"
                 End Select
                 ' An empty range leaves State False, so this call falls back to the single account
@@ -70,7 +70,7 @@ Partial Public Class LedgerPanel
         ' TotalID/ControlID/DetailID columns are matched. Otherwise the row's ID is matched
         ' against the column of that level.
         Select Case Type
-            Case AccTools.AccTypes.BookType.Group
+            Case AccTools.AccTypes.BookType.RootLedger
                 If rbTypeNormal.Checked Then
                     ' When AccForm holds more than one account, all of them are ORed together and
                     ' UseRow is not used.
@@ -114,7 +114,7 @@ Partial Public Class LedgerPanel
 
                 End If
 
-            Case AccTools.AccTypes.BookType.Control
+            Case AccTools.AccTypes.BookType.CommonLedger
                 If rbTypeNormal.Checked Then
                     If AccForm.Count > 1 Then
                         FilterFull &= " AND (1=0"
@@ -150,7 +150,7 @@ Partial Public Class LedgerPanel
                         End If
                     End If
                 End If
-            Case AccTools.AccTypes.BookType.Detail1
+            Case AccTools.AccTypes.BookType.DetailedLedger
                 If rbTypeNormal.Checked Then
                     If AccForm.Count > 1 Then
                         FilterFull &= " AND (1=0"
@@ -187,7 +187,7 @@ Partial Public Class LedgerPanel
                     End If
                 End If
 
-            Case AccTools.AccTypes.BookType.Detail2
+            Case AccTools.AccTypes.BookType.DoubleDetailedLedger
                 If rbTypeNormal.Checked Then
                     If AccForm.Count > 1 Then
                         FilterFull &= " AND (1=0"
@@ -225,7 +225,7 @@ Partial Public Class LedgerPanel
 
                 End If
             ' This level adds no account condition.
-            Case AccTools.AccTypes.BookType.Detail3
+            Case AccTools.AccTypes.BookType.JounalLedger
                 FilterFull &= " AND ID>0 "
         End Select
 

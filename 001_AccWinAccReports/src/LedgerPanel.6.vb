@@ -102,7 +102,7 @@ Partial Public Class LedgerPanel
                             daDocumentGoods.Fill(dtDocSum)
                             If rbBrief.Checked Then
                                 Dim ConstDesc As String
-                                If Type <> AccTypes.BookType.Journal Then
+                                If Type <> AccTypes.BookType.JounalLedger Then
                                     ConstDesc = "به شرح مندرج در دفتر روزنامه"
                                 Else
                                     ConstDesc = "به شــرح سنـد"
@@ -121,7 +121,7 @@ Partial Public Class LedgerPanel
                                     End If
 
 
-                                    If Type = AccTypes.BookType.Journal Then
+                                    If Type = AccTypes.BookType.JounalLedger Then
                                         If AppConfig.Global.ShowConstDescInJournal Then TotalTitle &= " - " & ConstDesc
                                     Else
                                         If AppConfig.Global.ShowConstDescInLedgers Then TotalTitle &= " - " & ConstDesc
@@ -148,7 +148,7 @@ Partial Public Class LedgerPanel
                             Else
 
 
-                                If Type = AccTypes.BookType.Journal Then
+                                If Type = AccTypes.BookType.JounalLedger Then
                                     For Each DocGoodsRow As dsReports.AccDocumentGoodsRow In dtDocGoods
                                         ' In journal mode each line is labelled with its full
                                         ' account code and title. The voucher description is kept

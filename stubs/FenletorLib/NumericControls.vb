@@ -4,6 +4,11 @@ Namespace FenletorLib
     ''' <summary>A NumericUpDown (it brings ISupportInitialize, which the designers cast to).</summary>
     Public Class azNumericUpDown
         Inherits NumericUpDown
+
+        Public Sub New()
+            ' Mono draws no text in a right-to-left NumericUpDown.
+            RightToLeft = RightToLeft.No
+        End Sub
     End Class
 
     ''' <summary>A right-aligned text box holding a Decimal Value: shows it (with thousands separators when

@@ -47,6 +47,8 @@ Public Class SqlDb
     Public Shared Function Translate(ByVal Sql As String) As String
         Sql = Regex.Replace(Sql, "\bWITH\s*\(\s*NOLOCK\s*\)", " ", RegexOptions.IgnoreCase)
         Sql = Regex.Replace(Sql, "\[?\bdbo\]?\.", "", RegexOptions.IgnoreCase)
+        ' SQL Server ends a number at a letter ("ControlID=102AND (...)"); SQLite needs the space.
+        Sql = Regex.Replace(Sql, "(?<=[=<>\s]\d+)(?=(AND|OR)\b)", " ", RegexOptions.IgnoreCase)
         ' Convert(datetime, 'yyyy/MM/dd[ HH:mm[.ss]]', 111) becomes the stored text form of that date.
         Return Regex.Replace(Sql, "Convert\s*\(\s*datetime\s*,\s*'(\d+)/(\d+)/(\d+)(?:\s+(\d+):(\d+)(?:[:.](\d+))?)?[^']*'\s*,\s*111\s*\)",
             Function(m) String.Format("'{0:0000}-{1:00}-{2:00} {3:00}:{4:00}:{5:00}'", CInt(m.Groups(1).Value), CInt(m.Groups(2).Value), CInt(m.Groups(3).Value),

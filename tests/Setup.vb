@@ -1,0 +1,24 @@
+Imports AccWin.AccTools
+
+''' <summary>
+''' Opens the sample company database on the SQL Server stand-in (port in ACCWIN_SQL_PORT) as the
+''' admin user before any test runs.
+''' </summary>
+<SetUpFixture>
+Public Class Setup
+    Public Shared Function ConnectionString(Optional ByVal Database As String = "AccWin 1403") As String
+        Return "Data Source=127.0.0.1," & Environment.GetEnvironmentVariable("ACCWIN_SQL_PORT") & ";Initial Catalog=" & Database & ";User ID=sa;Password=sa;Pooling=false"
+    End Function
+
+    ''' <summary>
+    ''' Loads the company for another user, as the start does.
+    ''' </summary>
+    Public Shared Sub LoadAs(ByVal UserName As String)
+        SharedData.Load(ConnectionString(), UserName)
+    End Sub
+
+    <OneTimeSetUp>
+    Public Sub LoadAdmin()
+        LoadAs("admin")
+    End Sub
+End Class
