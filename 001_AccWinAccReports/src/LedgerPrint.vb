@@ -52,7 +52,6 @@ Public Class LedgerPrint
             Me.ShowEndDate = ShowEndDate
             MultiLine = options.MultiLine
             UseAlternate = options.UseAlternate
-            ' The job's name tells the printed accounts apart (CUPS-PDF names its files after it).
             DocumentName = BookTitle & " " & AccountCode
             DefaultPageSettings.Margins = New Margins(40, 40, 40, 40)
             DefaultPageSettings.Landscape = options.Paper = PrinterOptions.PaperType.Landscape
@@ -73,13 +72,25 @@ Public Class LedgerPrint
 
         Protected Overrides Sub OnPrintPage(e As PrintPageEventArgs)
             MyBase.OnPrintPage(e)
-            Dim g As Graphics = e.Graphics
-            Dim area As RectangleF = e.MarginBounds
-            ' Mono's printer puts text into its box right only in points (its preview in the default unit).
-            If Not PrintController.IsPreview Then
-                g.PageUnit = GraphicsUnit.Point
-                area = New RectangleF(area.X * 0.72F, area.Y * 0.72F, area.Width * 0.72F, area.Height * 0.72F)
+            If PrintController.IsPreview Then
+                DrawPage(e.Graphics, e)
+                Exit Sub
             End If
+            ' Mono's printer sizes and places text unlike its preview, so it gets the page as the preview
+            ' draws it, at 300 dots an inch.
+            Using page As New Bitmap(e.PageBounds.Width * 3, e.PageBounds.Height * 3)
+                page.SetResolution(100, 100)
+                Using g As Graphics = Graphics.FromImage(page)
+                    g.Clear(Color.White)
+                    g.ScaleTransform(3, 3)
+                    DrawPage(g, e)
+                End Using
+                e.Graphics.DrawImage(page, e.PageBounds)
+            End Using
+        End Sub
+
+        Private Sub DrawPage(g As Graphics, e As PrintPageEventArgs)
+            Dim area As RectangleF = e.MarginBounds
             Dim lineHeight As Single = RowFont.GetHeight(g) + 6
             PageNumber += 1
 
