@@ -147,7 +147,10 @@ Public Class AccToolsTests
             config.ShowCostCenter = True
             config.ShowProject = True
             Dim centers() As DataRow = SharedData.CostCenters.Select("", "Code")
-            Using p As LedgerPanel = Panel(AccTypes.BookType.JounalLedger)
+            Dim acc As dsAccounts.AccListRow = Accounts("ControlID=102 AND DetailID1=0")(0)
+            Using p As LedgerPanel = Panel(AccTypes.BookType.CommonLedger)
+                p.acAccount.SelectedRow = acc
+                CType(Member(p, "cbNote"), CheckBox).Checked = True
                 p.acCostCenterFrom.SelectedRow = centers(0)
                 p.acCostCenterTo.SelectedRow = centers(1)
                 p.rbProjectRange.Checked = False
@@ -161,6 +164,10 @@ Public Class AccToolsTests
                 f = Filters(p)(0)
                 StringAssert.Contains("AND (CostCenter = " & centers(0)("ID") & ")", f)
                 StringAssert.Contains("AND (Project > 0)", f)
+                Dim expected As Object = Query("SELECT COUNT(*) FROM AccDocumentGoods WHERE TotalID=@p0 AND ControlID=@p1 AND CostCenter=@p2 AND Project > 0",
+                                               acc.TotalID, acc.ControlID, centers(0)("ID"))(0)
+                Assert.That(expected, [Is].GreaterThan(0))
+                Assert.AreEqual(expected, Query("SELECT COUNT(*) FROM AccDocumentGoodsPhase2 WITH(NOLOCK) WHERE " & f)(0))
             End Using
         Finally
             config.ShowCostCenter = shown(0)
