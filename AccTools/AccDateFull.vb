@@ -40,10 +40,12 @@ Public Class AccDateFull
 
     Public Property GeorgianStr As String
         Get
-            Return GeorgianValue.ToString("yyyy/MM/dd", CultureInfo.InvariantCulture)
+            Return DateValue.GeorgianStr
         End Get
         Set(ByVal value As String)
-            GeorgianValue = Date.ParseExact(value, "yyyy/MM/dd", CultureInfo.InvariantCulture)
+            Dim d As New PersianDate
+            d.GeorgianStr = value
+            DateValue = d
         End Set
     End Property
 
