@@ -7,13 +7,6 @@ Imports FenletorLib
 <TestFixture>
 Public Class AccToolsTests
 
-    ''' <summary>
-    ''' A control the form declares Friend, read by reflection.
-    ''' </summary>
-    Private Shared Function Member(ByVal o As Object, ByVal Name As String) As Object
-        Return o.GetType.GetProperty(Name, BindingFlags.Instance Or BindingFlags.Public Or BindingFlags.NonPublic).GetValue(o)
-    End Function
-
     Private Shared Function Accounts(ByVal LevelFilter As String) As dsAccounts.AccListRow()
         Return SharedData.dsoAccounts.AccList.Select(LevelFilter, "Code").Cast(Of dsAccounts.AccListRow).ToArray
     End Function
@@ -54,7 +47,7 @@ Public Class AccToolsTests
                 Assert.IsTrue(p.Visible)
                 Assert.AreEqual("  تهیه دفتر معین", p.Text)
                 Assert.IsTrue(p.btnShow.Enabled)
-                Assert.IsFalse(CType(Member(p, "btnPrint"), Button).Enabled)
+                Assert.IsFalse(CType(Setup.Member(p, "btnPrint"), Button).Enabled)
             End Using
             Setup.LoadAs("guest")
             Using p As New LedgerPanel
@@ -101,7 +94,7 @@ Public Class AccToolsTests
         Dim range() As dsAccounts.AccListRow = Level2().Take(3).ToArray
         Using p As LedgerPanel = Panel(AccTypes.BookType.CommonLedger)
             p.acAccount.SelectedRow = range(0)
-            CType(Member(p, "acAccountTo"), AccAccountFull).SelectedRow = range(2)
+            CType(Setup.Member(p, "acAccountTo"), AccAccountFull).SelectedRow = range(2)
             For i As Integer = 0 To 2
                 Dim more As Boolean
                 Dim f() As String = Filters(p, more)
@@ -131,7 +124,7 @@ Public Class AccToolsTests
     Public Sub GoodsAccountAddsItsItemsOnly()
         Dim goods As dsAccounts.AccListRow = Accounts("Code='6-01-001'")(0)
         Using p As LedgerPanel = Panel(AccTypes.BookType.CommonLedger)
-            CType(Member(p, "acGoodsType"), AccAccountFull).SelectedRow = goods
+            CType(Setup.Member(p, "acGoodsType"), AccAccountFull).SelectedRow = goods
             Dim f As String = Filters(p)(0)
             StringAssert.Contains(" AND ( ItemID in (Select DocItemID from AccSelAndBuyForm1 WITH(NOLOCK) where TotalID=6 AND ControlID=601 AND DetailID1=1004)", f)
             StringAssert.Contains("WHERE OrderTotalID=6 AND OrderControlID=601 AND OrderDetailID1=1004 AND OrderDetailID2=0 )))", f)
@@ -150,7 +143,7 @@ Public Class AccToolsTests
             Dim acc As dsAccounts.AccListRow = Accounts("ControlID=102 AND DetailID1=0")(0)
             Using p As LedgerPanel = Panel(AccTypes.BookType.CommonLedger)
                 p.acAccount.SelectedRow = acc
-                CType(Member(p, "cbNote"), CheckBox).Checked = True
+                CType(Setup.Member(p, "cbNote"), CheckBox).Checked = True
                 p.acCostCenterFrom.SelectedRow = centers(0)
                 p.acCostCenterTo.SelectedRow = centers(1)
                 p.rbProjectRange.Checked = False
@@ -200,13 +193,13 @@ Public Class AccToolsTests
             f.dtAccounts.AddAccChequeAccountsRow(2, acc.TotalID, acc.ControlID, 0, 0, 100D, 1)
             f.dtAccounts.AddAccChequeAccountsRow(3, acc.TotalID, acc.ControlID, 0, 0, 10D, 2)
             f.Show()
-            Dim value = Function(n As Integer) CType(Member(f, "txtValue0" & n), AccNumber2).Value
+            Dim value = Function(n As Integer) CType(Setup.Member(f, "txtValue0" & n), AccNumber2).Value
             Assert.That(deb + cred, [Is].GreaterThan(0))
             Assert.AreEqual((cred - deb) / 2, value(1))
             Assert.AreEqual(deb, value(2))
             Assert.AreEqual(cred / 10, value(3))
             Assert.AreEqual(0D, value(4))
-            Assert.AreEqual(value(1) + value(2) + value(3), CType(Member(f, "lblSum"), AccRialLabel).Value)
+            Assert.AreEqual(value(1) + value(2) + value(3), CType(Setup.Member(f, "lblSum"), AccRialLabel).Value)
         End Using
     End Sub
 
@@ -222,7 +215,7 @@ Public Class AccToolsTests
         Using ac As New AccAccountFull With {.SelectionLevel = ListLevel.Level2}
             Dim selected As DataRow = Nothing
             AddHandler ac.AccSelected, Sub(s, e) selected = e.Row
-            Dim code As TextBox = Member(ac, "txtCode")
+            Dim code As TextBox = Setup.Member(ac, "txtCode")
             Dim enter As MethodInfo = ac.GetType.GetMethod("txtCode_KeyDown", BindingFlags.Instance Or BindingFlags.NonPublic)
             code.Text = acc.Code
             enter.Invoke(ac, {code, New KeyEventArgs(Keys.Enter)})

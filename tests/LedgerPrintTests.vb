@@ -1,5 +1,4 @@
 Imports System.Drawing.Printing
-Imports System.Reflection
 Imports AccWin.AccReports
 Imports AccWin.AccTools
 Imports AccWinData
@@ -8,22 +7,7 @@ Imports FenletorTools
 
 <TestFixture>
 Public Class LedgerPrintTests
-    Private Main As Form
-
-    <SetUp>
-    Public Sub OpenMain()
-        Main = New Form With {.IsMdiContainer = True}
-        Main.Show()
-    End Sub
-
-    <TearDown>
-    Public Sub CloseMain()
-        Main.Dispose()
-    End Sub
-
-    Private Shared Function Member(ByVal o As Object, ByVal Name As String) As Object
-        Return o.GetType.GetProperty(Name, BindingFlags.Instance Or BindingFlags.Public Or BindingFlags.NonPublic).GetValue(o)
-    End Function
+    Inherits MainWindowTests
 
     ''' <summary>
     ''' The level-1 ledger panel of an account from 1403/01/13 to the year's end, in the main window.
@@ -46,7 +30,7 @@ Public Class LedgerPrintTests
         Using ok As New Timer With {.Interval = 50}
             AddHandler ok.Tick, Sub() Application.OpenForms.OfType(Of PrinterOptions).ToList.ForEach(Sub(f) f.DialogResult = DialogResult.OK)
             ok.Start()
-            CType(Member(p, "btnPrint"), Button).PerformClick()
+            CType(Setup.Member(p, "btnPrint"), Button).PerformClick()
         End Using
         Return Main.MdiChildren.OfType(Of PrintPreviewDialog).Last.Document
     End Function
@@ -74,8 +58,8 @@ Public Class LedgerPrintTests
     <TestCase("bydate", 6)>
     Public Sub EachModeHandsTheAccountsRowsAndPreviousSumsToThePreview(ByVal Mode As String, ByVal Rows As Integer)
         Dim p As LedgerPanel = Panel("1")
-        CType(Member(p, If(Mode = "bydate", "rbBriefByDate", If(Mode = "detailed", "rbDetailed", "rbBrief"))), RadioButton).Checked = True
-        CType(Member(p, "cbFullAccount"), CheckBox).Checked = Mode = "full"
+        CType(Setup.Member(p, If(Mode = "bydate", "rbBriefByDate", If(Mode = "detailed", "rbDetailed", "rbBrief"))), RadioButton).Checked = True
+        CType(Setup.Member(p, "cbFullAccount"), CheckBox).Checked = Mode = "full"
         p.txtBriefByDateDays.Value = 30
         Dim doc As LedgerPrint.LedgerDocument = Print(p)
         Assert.AreEqual(Rows, doc.Table.Count)

@@ -7,17 +7,10 @@ Imports AccWin.AccReports
 ''' </summary>
 <TestFixture, Apartment(Threading.ApartmentState.STA)>
 Public Class LedgerShowTests
-    Private Main As Form
-
-    <SetUp>
-    Public Sub OpenMain()
-        Main = New Form With {.IsMdiContainer = True}
-        Main.Show()
-    End Sub
+    Inherits MainWindowTests
 
     <TearDown>
-    Public Sub CloseMain()
-        Main.Close()
+    Public Sub ResetJournalLayout()
         SharedData.AppConfig.Global.JournalFactorNumShow = 1
     End Sub
 

@@ -17,6 +17,13 @@ Public Class Setup
         SharedData.Load(ConnectionString(), UserName)
     End Sub
 
+    ''' <summary>
+    ''' A control the form declares Friend, read by reflection.
+    ''' </summary>
+    Public Shared Function Member(ByVal o As Object, ByVal Name As String) As Object
+        Return o.GetType.GetProperty(Name, Reflection.BindingFlags.Instance Or Reflection.BindingFlags.Public Or Reflection.BindingFlags.NonPublic).GetValue(o)
+    End Function
+
     <OneTimeSetUp>
     Public Sub LoadAdmin()
         LoadAs("admin")
