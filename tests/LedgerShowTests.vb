@@ -67,6 +67,23 @@ Public Class LedgerShowTests
     End Sub
 
     <Test>
+    Public Sub CombinedReportsListTheItemsOfEveryCheckedCompany()
+        ' 1-01 cash: debit 50,000,000 and credit 2,500,000 in 1403, debit 25,000,000 in 1402.
+        AccToolsSettings.UseCombinedReports = True
+        Try
+            Dim p As LedgerPanel = Panel(AccTypes.BookType.CommonLedger, 101)
+            CType(Setup.Member(p, "cbCurYear"), CheckBox).Checked = False
+            For Each cb As CheckBox In CType(Setup.Member(p, "pnlList"), Control).Controls
+                cb.Checked = True
+            Next
+            Dim f As LedgerShow = ShowLedger(p)
+            Assert.That({Find(f, "lblSumDebit").Value, Find(f, "lblSumCredit").Value, Find(f, "lblBalance").Value}, [Is].EqualTo(New Object() {75000000, 2500000, 72500000}))
+        Finally
+            AccToolsSettings.UseCombinedReports = False
+        End Try
+    End Sub
+
+    <Test>
     Public Sub JournalListsEveryItemWithItsAccount()
         Dim p As LedgerPanel = Panel(AccTypes.BookType.JounalLedger, 0)
         p.rbByDocNo.Checked = True

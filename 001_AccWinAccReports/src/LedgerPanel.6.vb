@@ -8,15 +8,16 @@ Partial Public Class LedgerPanel
     ''' <summary>
     ''' For each checked company in pnlList, loads that company's account list, builds the ledger
     ''' filter and fills voucher lines in the chosen mode. An error for one company is shown and the
-    ''' loop goes on to the next company.
+    ''' loop goes on to the next company. Returns the lines of every company and pass in one table.
     ''' </summary>
-    Private Sub LoadLedgerData()
+    Friend Function LoadLedgerData() As dsReports.AccDocumentGoodsDataTable
         Dim Filter As String = ""
         Dim ListFilter As String = ""
         Dim DtSource As SqlClient.SqlConnection
         Dim DS As New dsAccounts
         Dim DebitSum As Decimal = 0
         Dim CreditSum As Decimal = 0
+        Dim dtAllDocGoods As New dsReports.AccDocumentGoodsDataTable
         ' Every control in pnlList must be a CheckBox, or the cast throws. Tag selects the company
         ' connection and Text names the company in messages and added rows.
         For Each cb As CheckBox In pnlList.Controls
@@ -167,6 +168,7 @@ Partial Public Class LedgerPanel
                             daDocumentGoods.SelectCommand.CommandText = CurrentCmd
 
                         End Try
+                        dtAllDocGoods.Merge(dtDocGoods)
                         ' The sums build up across passes and companies. The loop matches rows by
                         ' their tag rather than by position, so row order does not matter.
                         If cbSumOfPreviusePage.Checked Then
@@ -192,7 +194,8 @@ Partial Public Class LedgerPanel
             End If
         Next
         acAccount.SelectAll()
-    End Sub
+        Return dtAllDocGoods
+    End Function
 
 
 End Class

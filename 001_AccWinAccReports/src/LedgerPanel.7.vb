@@ -123,6 +123,12 @@ Partial Public Class LedgerPanel
             Dim oldText As String = daDocumentGoods.SelectCommand.CommandText
             Dim aTable = New dsReports.AccDocumentGoodsDataTable
             Try
+                ' With combined reports the checked companies' lines replace this query and the
+                ' processing below.
+                If AccToolsSettings.UseCombinedReports Then
+                    aTable = LoadLedgerData()
+                    Exit Try
+                End If
                 If rbDetailed.Checked Then
                     daDocumentGoods.SelectCommand.CommandText &= " Where " & dateFilter
                 ElseIf rbBrief.Checked Then
@@ -249,9 +255,9 @@ Partial Public Class LedgerPanel
             End Try
             Dim SumCreditValue As Decimal = 0
             Dim SumDebitValue As Decimal = 0
-            If cbSumOfPreviusePage.Checked Then
+            If cbSumOfPreviusePage.Checked AndAlso Not AccToolsSettings.UseCombinedReports Then
                 ' Reads exactly two rows, which the query above always returns. The rows are
-                ' matched by their tag column, not by position.
+                ' matched by their tag column, not by position. Combined reports carry no sums.
                 For i As Integer = 0 To 1
                     Dim row As Object = dtCounter.Rows(i)(2)
                     If row = 3 Then

@@ -28,18 +28,23 @@ Public Class LedgerShow
         Dim Before As New DataTable
         Dim FilterFull As String = "", FilterBefore As String = "", FilterNoDate As String = ""
         Dim da As New SqlClient.SqlDataAdapter("", SharedData.MainConnection)
-        ' An account range gives one filter per account; the items of them all go into one list.
-        Dim DoAgain As Boolean
-        Do
-            DoAgain = owner.ComputeLedgerFilter(FilterFull, FilterBefore, FilterNoDate)
-            da.SelectCommand.CommandText = "SELECT * FROM AccDocumentGoodsPhase2 WITH(NOLOCK) Where " & FilterFull
-            da.Fill(Items)
-            ' Only a date or number period has items before it to carry forward.
-            If owner.rbByDate.Checked OrElse owner.rbByDocNo.Checked Then
-                da.SelectCommand.CommandText = "SELECT SUM(Debit), SUM(Credit) FROM AccDocumentGoodsPhase2 WITH(NOLOCK) Where " & FilterBefore
-                da.Fill(Before)
-            End If
-        Loop While DoAgain
+        ' With combined reports the items are the checked companies' lines, with none before them.
+        If AccToolsSettings.UseCombinedReports Then
+            Items = owner.LoadLedgerData()
+        Else
+            ' An account range gives one filter per account; the items of them all go into one list.
+            Dim DoAgain As Boolean
+            Do
+                DoAgain = owner.ComputeLedgerFilter(FilterFull, FilterBefore, FilterNoDate)
+                da.SelectCommand.CommandText = "SELECT * FROM AccDocumentGoodsPhase2 WITH(NOLOCK) Where " & FilterFull
+                da.Fill(Items)
+                ' Only a date or number period has items before it to carry forward.
+                If owner.rbByDate.Checked OrElse owner.rbByDocNo.Checked Then
+                    da.SelectCommand.CommandText = "SELECT SUM(Debit), SUM(Credit) FROM AccDocumentGoodsPhase2 WITH(NOLOCK) Where " & FilterBefore
+                    da.Fill(Before)
+                End If
+            Loop While DoAgain
+        End If
 
         Dim Balance As Decimal = 0, SumDebit As Decimal = 0, SumCredit As Decimal = 0
         For Each r As DataRow In Before.Rows
