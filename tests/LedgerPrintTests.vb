@@ -105,4 +105,22 @@ Public Class LedgerPrintTests
             Assert.AreEqual({200 + 10 * Math.Min((k + 1) * perPage, 150), 1000D}, pages.Carried(k))
         Next
     End Sub
+
+    <Test>
+    Public Sub WrappedDescriptionIsWholeInThePreview()
+        ' With the due date column, this sell factor's description wraps its last word onto a second line.
+        Dim t As New dsReports.AccDocumentGoodsDataTable
+        t.Rows.Add(10, 10, 10, #11/21/2024#, 1, False, 101, 2, 201, 1003, 10003, 0D, 5000000D, "فروش نسیه ذرت به بازرگانی احمدی")
+        Call New LedgerPrint().ShowReport("دفتر معین", t, "", "", "", "", New PrinterOptions, 0D, 0D, Main, False, True, False, "")
+        Dim pages As New PreviewPrintController
+        Dim doc As LedgerPrint.LedgerDocument = Main.MdiChildren.OfType(Of PrintPreviewDialog).Single.Document
+        doc.PrintController = pages
+        doc.Print()
+        ' The row's frame lies between the second and third lines across the page; a cut text shows
+        ' against the row's bottom line, a whole one leaves it as clear as its top line.
+        Dim page As Drawing.Bitmap = pages.GetPreviewPageInfo(0).Image
+        Dim ink = Function(y As Integer) Enumerable.Range(0, page.Width).Where(Function(x) page.GetPixel(x, y).A > 128 AndAlso page.GetPixel(x, y).R < 128).ToArray
+        Dim lines = Enumerable.Range(0, page.Height).Where(Function(y) ink(y).Length > page.Width / 2).ToArray
+        CollectionAssert.AreEqual(ink(lines(1) + 1), ink(lines(2) - 1))
+    End Sub
 End Class

@@ -145,7 +145,7 @@ Public Class LedgerPrint
                 Dim row As dsReports.AccDocumentGoodsRow = Table.DefaultView(RowIndex).Row
                 Dim description As String = row("Description").ToString
                 Dim rowHeight As Single = lineHeight
-                If MultiLine Then rowHeight = Math.Max(lineHeight, g.MeasureString(description, RowFont, CInt(widths(descColumn)) - 4, fmt).Height + 6)
+                If MultiLine Then rowHeight = Math.Max(lineHeight, g.MeasureString(description, RowFont, New SizeF(widths(descColumn) - 4, area.Height), fmt).Height + 6)
                 If y + rowHeight > bottom AndAlso RowIndex > firstRow Then Exit While
                 If UseAlternate AndAlso RowIndex Mod 2 = 1 Then g.FillRectangle(Brushes.WhiteSmoke, area.Left, y, area.Width, rowHeight)
                 _CarriedDebit += row.Debit
