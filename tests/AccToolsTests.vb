@@ -90,6 +90,20 @@ Public Class AccToolsTests
     End Sub
 
     <Test>
+    Public Sub DatesTypedWithAllCheckedAreTheFiltersDates()
+        Using p As New LedgerPanel
+            p.Show(AccTypes.BookType.CommonLedger)
+            p.acAccount.SelectedRow = Level2()(0)
+            p.txtDateFrom.Focus()
+            p.txtDateFrom.Text = "1403/02/01"
+            p.txtDateTo.Focus()
+            p.txtDateTo.Text = "1403/05/31"
+            p.btnShow.Focus()
+            StringAssert.EndsWith(" AND DocDate >=  Convert(datetime,'2024/04/20', 111) AND DocDate <= Convert(datetime,'2024/08/21 23:59.99', 111)", Filters(p)(0))
+        End Using
+    End Sub
+
+    <Test>
     Public Sub AccountRangeIsWalkedOneAccountAPass()
         Dim range() As dsAccounts.AccListRow = Level2().Take(3).ToArray
         Using p As LedgerPanel = Panel(AccTypes.BookType.CommonLedger)

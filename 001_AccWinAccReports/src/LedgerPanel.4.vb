@@ -323,7 +323,7 @@ Partial Public Class LedgerPanel
         SuspendLayout()
         ' Choosing all resets the date and number pickers to the full span of stored documents.
         ' txtDocFrom.Minimum keeps the value set on load.
-        If sender Is rbByAll Then
+        If sender Is rbByAll AndAlso rbByAll.Checked Then
             Using doc As New Document
                 txtDateFrom.DateValue = New PersianDate(doc.GetFirstDate)
                 If txtDateFrom.DateValue.Year = 0 Then
