@@ -54,6 +54,14 @@ Public Class LedgerShowTests
     End Sub
 
     <Test>
+    Public Sub F10InTheAccountBoxShowsTheLedger()
+        Dim p As LedgerPanel = Panel(AccTypes.BookType.CommonLedger, 102)
+        Dim box As Control = Setup.Member(p.acAccount, "txtCode")
+        box.PreProcessMessage(Message.Create(box.Handle, &H100, New IntPtr(Keys.F10), IntPtr.Zero))
+        Assert.That(Main.MdiChildren.OfType(Of LedgerShow).Count, [Is].EqualTo(1))
+    End Sub
+
+    <Test>
     Public Sub ByNumberStartsFromTheDocumentsBefore()
         ' 1-03 receivables: doc 3 (debit 8,000,000) before number 4, then docs 4 and 8.
         Dim p As LedgerPanel = Panel(AccTypes.BookType.CommonLedger, 103)

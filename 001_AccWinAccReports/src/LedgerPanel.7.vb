@@ -558,6 +558,16 @@ Partial Public Class LedgerPanel
         If Not btnPrint.Enabled Then Exit Sub
         btnPrint_Click(sender, e)
     End Sub
+    ''' <summary>
+    ''' The menu's shortcut keys from any control of the panel: Mono keeps no shortcut that is set
+    ''' after the item is added to the menu.
+    ''' </summary>
+    Protected Overrides Function ProcessCmdKey(ByRef msg As Message, ByVal keyData As Keys) As Boolean
+        For Each mi As ToolStripMenuItem In cmMain.Items
+            If keyData = mi.ShortcutKeys Then mi.PerformClick() : Return True
+        Next
+        Return MyBase.ProcessCmdKey(msg, keyData)
+    End Function
     Private Sub LedgerPanel_Shown(sender As Object, e As EventArgs) Handles Me.Shown
         Ledger_Activated(sender, e)
     End Sub
