@@ -214,7 +214,6 @@ Partial Class DefineComputedAccount
         'btnOk
         '
         Me.btnOk.BackColor = System.Drawing.SystemColors.Control
-        Me.btnOk.DialogResult = System.Windows.Forms.DialogResult.OK
         Me.btnOk.Dock = System.Windows.Forms.DockStyle.Right
         Me.btnOk.FlatStyle = System.Windows.Forms.FlatStyle.System
         Me.btnOk.Font = New System.Drawing.Font("Tahoma", 9.75!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(178, Byte))

@@ -85,8 +85,6 @@ Public Class DefineComputedAccount
         If txtTitle.Text.Trim.Length <= 0 Then
             AzMsgBox.Show("لازم است عنوان را مشخص نمایید.", "توجه", MessageBoxButtons.OK, MessageBoxIcon.Error)
             txtTitle.Focus()
-            ' btnOk is set to close with OK, so this resets the result to keep the dialog open.
-            DialogResult = DialogResult.None
             Return
         End If
         dtAccounts.Clear()
@@ -97,6 +95,8 @@ Public Class DefineComputedAccount
                 dtAccounts.AddAccChequeAccountsRow(i, acc.TotalID, acc.ControlID, acc.DetailID1, acc.DetailID2, percentControls(i).Value, cbControls(i).SelectedIndex)
             End If
         Next
+        ' Set only here: under Mono a modal form closes as soon as its DialogResult is set.
+        DialogResult = DialogResult.OK
     End Sub
 
     ''' <summary>
