@@ -11,9 +11,16 @@ Public Class MainForm
         If Not frm.Visible Then frm.Dispose()
     End Sub
 
+    ''' <summary>
+    ''' The computed account's rows of the last OK, handed to the next dialog.
+    ''' </summary>
+    Private ComputedAccounts As New AccWinData.dsDoc.AccChequeAccountsDataTable
+
     Private Sub miDefineComputedAccount_Click(ByVal sender As Object, ByVal e As EventArgs) Handles miDefineComputedAccount.Click
         Using frm As New DefineComputedAccount
-            frm.ShowDialog(Me)
+            ' A copy, so that Cancel leaves the kept rows as they were.
+            frm.dtAccounts = ComputedAccounts.Copy
+            If frm.ShowDialog(Me) = DialogResult.OK Then ComputedAccounts = frm.dtAccounts
         End Using
     End Sub
 
