@@ -71,10 +71,10 @@ Public Class PaperMargins
     Private Sub btnBackgroundColor_Click(sender As System.Object, e As System.EventArgs) Handles btnBackgroundColor.Click, btnEvenColor.Click
         ColorSelect.Color = sender.BackColor
         Language.Keyboard = Language.Keyboards.English
-        ' The dialog result is ignored. On Cancel, ColorSelect.Color still holds the button's own
-        ' colour, so nothing changes.
-        ColorSelect.ShowDialog(Me)
+        ' Only OK takes the colour: under Mono, ColorSelect.Color changes as soon as a colour is
+        ' clicked, Cancel included.
+        Dim result As DialogResult = ColorSelect.ShowDialog(Me)
         Language.Keyboard = Language.Keyboards.Farsi
-        sender.BackColor = ColorSelect.Color
+        If result = DialogResult.OK Then sender.BackColor = ColorSelect.Color
     End Sub
 End Class
