@@ -37,4 +37,19 @@ Public Class ToolDialogsTests
             Assert.That(f.dtAccounts.Rows.Cast(Of DataRow), [Is].EqualTo({row}))
         End Using
     End Sub
+
+    <Test>
+    Public Sub PaperPresetSetsTheSizeAndThePreviewFollowsTheMargins()
+        Using f As New PaperMargins
+            f.Show()
+            CType(Setup.Member(f, "rbA3Portrait"), RadioButton).Checked = True
+            f.txtLeft.Value = 30
+            f.txtUp.Value = 10
+            Assert.That({f.txtWidth.Value, f.txtHeight.Value}, [Is].EqualTo({297D, 420D}))
+            Assert.That(f.pnlPaper.Size, [Is].EqualTo(New Drawing.Size(297, 420)))
+            ' The white printing area fills the paper inside the margins (right and bottom 20).
+            Dim inner As Drawing.Size = f.pnlPaper.ClientSize
+            Assert.That(CType(Setup.Member(f, "Label1"), Label).Bounds, [Is].EqualTo(New Drawing.Rectangle(30, 10, inner.Width - 50, inner.Height - 30)))
+        End Using
+    End Sub
 End Class
