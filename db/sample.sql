@@ -48,6 +48,6 @@ INSERT INTO AccSellFactorTrucks VALUES (1, 1, 32, 3, 1);
 
 -- Purchase factor 1 of document 2: on credit, paid 60 days later.
 INSERT INTO AccFactor VALUES (1, 1, 60, 2, 201, 1003, 10003);
-INSERT INTO AccFactorDetail VALUES (1, 1, 2, 1);
+INSERT INTO AccFactorDetail VALUES (1, 1, 22, 1);
 
 INSERT INTO AccDocRelatedObject VALUES (22, 10, 1), (31, 7, 1), (41, 1, 1);

@@ -57,7 +57,7 @@ FROM AccSellFactorTrucks t JOIN AccSellFactor f ON f.ID = t.SellFactorID;
 -- Purchase factors: PayType 1 = on credit, PayTime days after the document; the person's account.
 CREATE TABLE AccFactor (ID bigint PRIMARY KEY, PayType int, PayTime int,
     PersonTotalID bigint, PersonControlID bigint, PersonDetailID1 bigint, PersonDetailID2 bigint);
--- DocItemID holds the document's ID and DocItemRelationID the items' RelationID.
+-- DocItemID holds the document item's ID and DocItemRelationID its RelationID.
 CREATE TABLE AccFactorDetail (ID bigint PRIMARY KEY, FactorID bigint, DocItemID bigint, DocItemRelationID int);
 
 -- The object a document item belongs to. ObjectType: 0 none, 1 ChequeIn, 2 ChequeInCash, 3 ChequeInReturn, 4 ChequeOut,

@@ -116,6 +116,22 @@ Public Class AccToolsTests
                 Assert.AreEqual(i < 2, more)
             Next
             Assert.AreEqual("", SharedData.dsoAccounts.AccList.DefaultView.RowFilter)
+            ' An end account without a start one walks no range.
+            p.acAccount.SelectedRow = Nothing
+            Dim rest As Boolean
+            StringAssert.DoesNotContain("ControlID=", Filters(p, rest)(0))
+            Assert.IsFalse(rest)
+        End Using
+    End Sub
+
+    <Test>
+    Public Sub AnotherBookAfterTheJournalShowsTheAccountPanelsAgain()
+        Using p As New LedgerPanel
+            p.Show(AccTypes.BookType.JounalLedger)
+            p.Show(AccTypes.BookType.CommonLedger)
+            For Each name As String In {"Panel6", "Panel7", "Panel8"}
+                Assert.IsTrue(CType(Setup.Member(p, name), Panel).Visible, name)
+            Next
         End Using
     End Sub
 

@@ -88,6 +88,62 @@ Public Class LedgerPrintTests
     End Sub
 
     <Test>
+    Public Sub BriefJournalSplitsALineWhoseAccountHasNoHeading()
+        ' Document 10 holds one line, with both sides, of total account 9, which has no heading.
+        Setup.Execute("INSERT INTO AccDocumentGoods (ID, Number, UserNumber, DocDate, Flags, IsPermanent, ItemID, TotalID, ControlID, DetailID1, DetailID2, Credit, Debit, Description, RelationID, ShowOrder) " &
+                      "VALUES (@p0, @p0, @p0, @p1, 1, 0, @p2, 9, 0, 0, 0, @p3, @p4, @p5, 0, 1)", 10, "2025-02-19 00:00:00", 101, 500000D, 300000D, "حساب بی سرفصل")
+        Dim errors As Integer = 0
+        Dim t As New Timer With {.Interval = 100}
+        AddHandler t.Tick, Sub()
+                               For Each box As Form In Application.OpenForms.Cast(Of Form).Where(Function(b) b.Text = "خطا").ToList
+                                   errors += 1
+                                   box.DialogResult = DialogResult.OK
+                               Next
+                           End Sub
+        t.Start()
+        Try
+            ' Printed from this company, and with combined reports from the checked one.
+            For Each combined As Boolean In {False, True}
+                AccToolsSettings.UseCombinedReports = combined
+                Dim p As New LedgerPanel With {.MdiParent = Main}
+                p.Show(AccTypes.BookType.JounalLedger)
+                CType(Setup.Member(p, "cbCurYear"), CheckBox).Checked = False
+                CType(Setup.Member(p, "rbBrief"), RadioButton).Checked = True
+                p.rbByDocNo.Checked = True
+                p.txtDocFrom.Value = 10
+                p.txtDocTo.Value = 10
+                Dim doc As LedgerPrint.LedgerDocument = Print(p)
+                Assert.That(doc.Table.Select(Function(r) {r.Debit, r.Credit}), [Is].EquivalentTo(New Decimal()() {New Decimal() {300000D, 0D}, New Decimal() {0D, 500000D}}))
+            Next
+            Assert.That(errors, [Is].EqualTo(0))
+        Finally
+            t.Stop()
+            AccToolsSettings.UseCombinedReports = False
+            Setup.Execute("DELETE FROM AccDocumentGoods WHERE ItemID=@p0", 101)
+        End Try
+    End Sub
+
+    <Test>
+    Public Sub CombinedLedgerCarriesTheCompaniesSumsBeforeThePeriod()
+        ' Account 1 before 1403/01/13: debit 250,000,000 in 1403 and 205,000,000 in 1402, no credit.
+        AccToolsSettings.UseCombinedReports = True
+        Try
+            Dim p As LedgerPanel = Panel("1")
+            CType(Setup.Member(p, "cbCurYear"), CheckBox).Checked = False
+            For Each cb As CheckBox In CType(Setup.Member(p, "pnlList"), Control).Controls
+                cb.Checked = True
+            Next
+            Dim doc As LedgerPrint.LedgerDocument = Print(p)
+            Assert.That({doc.SumDebitValue, doc.SumCreditValue}, [Is].EqualTo({455000000D, 0D}))
+            p.btnShow.PerformClick()
+            Dim g As DataGridView = Main.MdiChildren.OfType(Of LedgerShow).Last.Controls.Find("dgvLedger", True)(0)
+            Assert.That(g.Rows(0).Cells("colBalance").Value, [Is].EqualTo(455000000D))
+        Finally
+            AccToolsSettings.UseCombinedReports = False
+        End Try
+    End Sub
+
+    <Test>
     Public Sub LongLedgerCarriesEachPagesSumsToTheNext()
         Dim t As New dsReports.AccDocumentGoodsDataTable
         For i As Integer = 1 To 150

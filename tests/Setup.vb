@@ -18,6 +18,20 @@ Public Class Setup
     End Sub
 
     ''' <summary>
+    ''' Runs a statement on the company database; the values go in as @p0, @p1, ...
+    ''' </summary>
+    Public Shared Sub Execute(ByVal Sql As String, ByVal ParamArray Values() As Object)
+        Using cmd As New SqlClient.SqlCommand(Sql, SharedData.MainConnection)
+            For i As Integer = 0 To Values.Length - 1
+                cmd.Parameters.AddWithValue("@p" & i, Values(i))
+            Next
+            cmd.Connection.Open()
+            cmd.ExecuteNonQuery()
+            cmd.Connection.Close()
+        End Using
+    End Sub
+
+    ''' <summary>
     ''' A control the form declares Friend, read by reflection.
     ''' </summary>
     Public Shared Function Member(ByVal o As Object, ByVal Name As String) As Object

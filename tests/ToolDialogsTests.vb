@@ -39,6 +39,30 @@ Public Class ToolDialogsTests
     End Sub
 
     <Test>
+    Public Sub ComputedAccountKeepsFiftyRowsOnOk()
+        Using f As New DefineComputedAccount
+            For i As Integer = 1 To 50
+                f.dtAccounts.AddAccChequeAccountsRow(i, 1, 103, 0, 0, 100D, 0)
+            Next
+            Dim warned As Boolean = False
+            Using t As New Timer With {.Interval = 100}
+                AddHandler t.Tick, Sub()
+                                       For Each box As Form In Application.OpenForms.Cast(Of Form).Where(Function(b) b.Text = "توجه").ToList
+                                           warned = True
+                                           box.DialogResult = DialogResult.OK
+                                       Next
+                                   End Sub
+                t.Start()
+                f.Show()
+            End Using
+            CType(Setup.Member(f, "txtTitle"), TextBox).Text = "پنجاه حساب"
+            CType(Setup.Member(f, "btnOk"), Button).PerformClick()
+            Assert.That(warned, [Is].False)
+            Assert.That(f.dtAccounts.Count, [Is].EqualTo(50))
+        End Using
+    End Sub
+
+    <Test>
     Public Sub PaperPresetSetsTheSizeAndThePreviewFollowsTheMargins()
         Using f As New PaperMargins
             f.Show()

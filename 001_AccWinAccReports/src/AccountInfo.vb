@@ -116,8 +116,8 @@ Public Class AccountInfo
 
             txtCredit.Value = Math.Round(txtCredit.Value, 23)
             txtDebit.Value = Math.Round(txtDebit.Value, 23)
-            txtCredit.Value = Math.Round(txtCredit.Value, 23)
-            txtDebit.Value = Math.Round(txtDebit.Value, 23)
+            txtCredit2.Value = Math.Round(txtCredit2.Value, 23)
+            txtDebit2.Value = Math.Round(txtDebit2.Value, 23)
             ' A quantity of zero shows a mean of 0 instead of dividing by zero.
             If txtDebit.Value > 0 Then
                 txtBuyMean.Value = Math.Round(tmpBuy / txtDebit.Value, 23)

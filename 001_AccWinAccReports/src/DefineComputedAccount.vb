@@ -29,7 +29,7 @@ Public Class DefineComputedAccount
         ' cnt.
         For Each dr As AccWinData.dsDoc.AccChequeAccountsRow In dtAccounts
             If cnt > pnlMain.Controls.Count Then
-                If cnt < 50 Then
+                If cnt <= 50 Then
                     btnAddControl_Click(sender, e)
                 Else
                     AzMsgBox.Show("در این قسمت حداكثر 50 حساب قابل قبول است", "توجه")

@@ -55,9 +55,12 @@ Partial Public Class LedgerPanel
         acAccountTo.Enabled = True
         acGoodsType.Enabled = True
         acAccount.Visible = True
-        acAccountTo.Visible = True
+        acAccountTo.Visible = Not AccTools.AccToolsSettings.UseCombinedReports
         acGoodsType.Visible = True
         gbType.Visible = True
+        Panel6.Visible = True
+        Panel7.Visible = True
+        Panel8.Visible = True
 
         ' Reports is a bitmask with two bits per book type: the lower bit allows Show and the next
         ' bit allows Print. DK uses 1/2, DM 4/8, DT 16/32, DTT 64/128 and DRoz 256/512.

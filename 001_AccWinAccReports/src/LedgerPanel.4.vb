@@ -52,6 +52,11 @@ Partial Public Class LedgerPanel
                 DoNext = False
             End If
             res = DoNext
+        ElseIf acAccount.SelectedRow Is Nothing Then
+            ' With no account (the journal, or a cost centre or project alone) no account term is
+            ' added.
+            UseRow = Nothing
+            res = True
         Else
             ' This RowFilter is left in place on the shared view after the call.
             dsoAcc.AccList.DefaultView.RowFilter = "Code='" & acAccount.SelectedRow("Code") & "'"
@@ -449,7 +454,9 @@ Partial Public Class LedgerPanel
                     Case 2
                         JournalReportFormat = True
                     Case 3
-                        JournalReportFormat = New LedgerSelectFactorType().ShowDialog() = Windows.Forms.DialogResult.Yes
+                        Using frm As New LedgerSelectFactorType
+                            JournalReportFormat = frm.ShowDialog() = Windows.Forms.DialogResult.Yes
+                        End Using
                 End Select
             End If
         End If

@@ -25,7 +25,7 @@ Partial Public Class LedgerPanel
         If State = False Then
             ' A range walk is only set up when acAccount also has a selection, because its Code is
             ' read below without a check.
-            If acAccountTo.SelectedRow IsNot Nothing AndAlso (rbTypeNormal.Checked) Then
+            If acAccount.SelectedRow IsNot Nothing AndAlso acAccountTo.SelectedRow IsNot Nothing AndAlso (rbTypeNormal.Checked) Then
                 ' Sorting by Code makes the walk visit accounts in code order. Both ends of the
                 ' Code range are inclusive.
                 SharedData.dsoAccounts.AccList.DefaultView.Sort = "Code"

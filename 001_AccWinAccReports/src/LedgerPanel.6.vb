@@ -8,15 +8,16 @@ Partial Public Class LedgerPanel
     ''' <summary>
     ''' For each checked company in pnlList, loads that company's account list, builds the ledger
     ''' filter and fills voucher lines in the chosen mode. An error for one company is shown and the
-    ''' loop goes on to the next company. Returns the lines of every company and pass in one table.
+    ''' loop goes on to the next company. Returns the lines of every company and pass in one table,
+    ''' and in DebitSum and CreditSum the sums of their lines before the period.
     ''' </summary>
-    Friend Function LoadLedgerData() As dsReports.AccDocumentGoodsDataTable
+    Friend Function LoadLedgerData(Optional ByRef DebitSum As Decimal = 0, Optional ByRef CreditSum As Decimal = 0) As dsReports.AccDocumentGoodsDataTable
         Dim Filter As String = ""
         Dim ListFilter As String = ""
         Dim DtSource As SqlClient.SqlConnection
         Dim DS As New dsAccounts
-        Dim DebitSum As Decimal = 0
-        Dim CreditSum As Decimal = 0
+        DebitSum = 0
+        CreditSum = 0
         Dim dtAllDocGoods As New dsReports.AccDocumentGoodsDataTable
         ' Every control in pnlList must be a CheckBox, or the cast throws. Tag selects the company
         ' connection and Text names the company in messages and added rows.
@@ -73,8 +74,11 @@ Partial Public Class LedgerPanel
                                 daDocumentGoods.SelectCommand.Parameters.Add("@StartDate", SqlDbType.DateTime)
                                 daDocumentGoods.SelectCommand.Parameters.Item("@StartDate").Value = Me.txtDateFrom.DateValue.GeorgianValue
                                 If daDocumentGoods.SelectCommand.Connection.State = ConnectionState.Closed Then daDocumentGoods.SelectCommand.Connection.Open()
-                                daDocumentGoods.SelectCommand.ExecuteNonQuery()
-                                daDocumentGoods.SelectCommand.Connection.Close()
+                                Try
+                                    daDocumentGoods.SelectCommand.ExecuteNonQuery()
+                                Finally
+                                    daDocumentGoods.SelectCommand.Connection.Close()
+                                End Try
 
                                 daDocumentGoods.SelectCommand.CommandType = CommandType.Text
                                 daDocumentGoods.SelectCommand.CommandText = "SELECT 0 as ID, TempNumber as Number, Min(UserNumber) as UserNumber, TempDate as DocDate, Flags, 0 as ItemID, TotalID, 0 as ControlID, 0 as DetailID1, 0 as DetailID2,IsPermanent, Sum(Credit) as Credit, Sum(Debit) as Debit, '" + _
@@ -95,11 +99,11 @@ Partial Public Class LedgerPanel
                             daDocumentGoods.Fill(dtDocSum)
 
 
-                            ' Appends rows tagged 3 and 4, so dtDocSum holds four rows for the
-                            ' loop below.
+                            ' Appends rows tagged 3 and 4, the sums before the period, so dtDocSum
+                            ' holds four rows for the loop below.
                             daDocumentGoods.SelectCommand.CommandText = _
-                                "SELECT SUM(Credit) AS ValueSum, COUNT(*) AS ValueCount, 3 FROM dbo.AccDocumentGoods WITH(NOLOCK) WHERE (Credit > 0) AND " & Filter & " UNION" & _
-                                " SELECT SUM(Debit) AS ValueSum, COUNT(*) AS ValueCount, 4 FROM dbo.AccDocumentGoods WITH(NOLOCK) WHERE (Debit > 0) AND " & Filter
+                                "SELECT SUM(Credit) AS ValueSum, COUNT(*) AS ValueCount, 3 FROM dbo.AccDocumentGoods WITH(NOLOCK) WHERE (Credit > 0) AND " & ListFilter & " UNION" & _
+                                " SELECT SUM(Debit) AS ValueSum, COUNT(*) AS ValueCount, 4 FROM dbo.AccDocumentGoods WITH(NOLOCK) WHERE (Debit > 0) AND " & ListFilter
                             daDocumentGoods.Fill(dtDocSum)
                             If rbBrief.Checked Then
                                 Dim ConstDesc As String
@@ -137,7 +141,7 @@ Partial Public Class LedgerPanel
                                             DocGoodsRow.Flags, DocGoodsRow.IsPermanent, _
                                             DocGoodsRow.ItemID, DocGoodsRow.TotalID, 0, 0, 0, _
                                             DocGoodsRow.Credit, 0, TotalTitle, DocGoodsRow.DocDate, _
-                                            DocGoodsRow.DocDatePer, DocGoodsRow.DocDatePer, Total.Code, "", "", "", "", 0, 0, False, 0, 0, 0, False, cb.Text, 0, 0, 0, 0, "", 0, Now.Date, "", "", "", 0, "-1")
+                                            DocGoodsRow.DocDatePer, DocGoodsRow.DocDatePer, If(Total IsNot Nothing, Total.Code, ""), "", "", "", "", 0, 0, False, 0, 0, 0, False, cb.Text, 0, 0, 0, 0, "", 0, Now.Date, "", "", "", 0, "-1")
                                         ' The new row starts with null colours, so it takes no
                                         ' colour of its own.
                                         newDocGoodsRow.SetForeColorNull()
@@ -166,22 +170,24 @@ Partial Public Class LedgerPanel
                             End If
                         Finally
                             daDocumentGoods.SelectCommand.CommandText = CurrentCmd
+                            daDocumentGoods.SelectCommand.CommandType = CommandType.Text
 
                         End Try
                         dtAllDocGoods.Merge(dtDocGoods)
                         ' The sums build up across passes and companies. The loop matches rows by
-                        ' their tag rather than by position, so row order does not matter.
-                        If cbSumOfPreviusePage.Checked Then
+                        ' their tag rather than by position, so row order does not matter. Only a
+                        ' date or number period has lines before it; otherwise they are its own.
+                        If cbSumOfPreviusePage.Checked AndAlso (rbByDate.Checked OrElse rbByDocNo.Checked) Then
                             For X As Integer = 0 To 3
                                 Select Case dtDocSum.Rows(X).Item(2)
                                     Case 3
                                         ' A NULL sum means no lines matched, and it is skipped.
                                         If Not dtDocSum.Rows(X).Item(0) Is DBNull.Value Then
-                                            DebitSum += dtDocSum.Rows(X).Item(0)
+                                            CreditSum += dtDocSum.Rows(X).Item(0)
                                         End If
                                     Case 4
                                         If Not dtDocSum.Rows(X).Item(0) Is DBNull.Value Then
-                                            CreditSum += dtDocSum.Rows(X).Item(0)
+                                            DebitSum += dtDocSum.Rows(X).Item(0)
                                         End If
                                 End Select
                             Next

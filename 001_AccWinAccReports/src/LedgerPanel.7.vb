@@ -122,11 +122,13 @@ Partial Public Class LedgerPanel
             ' would stack another WHERE onto the text.
             Dim oldText As String = daDocumentGoods.SelectCommand.CommandText
             Dim aTable = New dsReports.AccDocumentGoodsDataTable
+            Dim SumCreditValue As Decimal = 0
+            Dim SumDebitValue As Decimal = 0
             Try
-                ' With combined reports the checked companies' lines replace this query and the
-                ' processing below.
+                ' With combined reports the checked companies' lines and their sums before the
+                ' period replace this query and the processing below.
                 If AccToolsSettings.UseCombinedReports Then
-                    aTable = LoadLedgerData()
+                    aTable = LoadLedgerData(SumDebitValue, SumCreditValue)
                     Exit Try
                 End If
                 If rbDetailed.Checked Then
@@ -161,8 +163,11 @@ Partial Public Class LedgerPanel
                     If daDocumentGoods.SelectCommand.Connection.State = ConnectionState.Closed Then
                         daDocumentGoods.SelectCommand.Connection.Open()
                     End If
-                    daDocumentGoods.SelectCommand.ExecuteNonQuery()
-                    daDocumentGoods.SelectCommand.Connection.Close()
+                    Try
+                        daDocumentGoods.SelectCommand.ExecuteNonQuery()
+                    Finally
+                        daDocumentGoods.SelectCommand.Connection.Close()
+                    End Try
 
                     ' Set back to Text before assigning SQL text, or the next Fill would try
                     ' to run the SELECT as a procedure name.
@@ -224,7 +229,7 @@ Partial Public Class LedgerPanel
                         ' from being counted twice.
                         If oRow.Credit <> 0 AndAlso oRow.Debit <> 0 Then
                             Dim newRow As dsReports.AccDocumentGoodsRow
-                            newRow = aTable.AddAccDocumentGoodsRow(oRow.ID, oRow.Number, oRow.UserNumber, oRow.DocDate, oRow.Flags, oRow.IsPermanent, oRow.ItemID, oRow.TotalID, 0, 0, 0, oRow.Credit, 0, sDesc, oRow.DocDate, oRow.DocDatePer, oRow.DocDatePer, ID.Code, "", "", "", "", 0, 0, False, 0, 0, 0, False, "", CDec(0), CDec(0), 0, 0, "", 0, Now.Date, "", "", "", 0, "-1")
+                            newRow = aTable.AddAccDocumentGoodsRow(oRow.ID, oRow.Number, oRow.UserNumber, oRow.DocDate, oRow.Flags, oRow.IsPermanent, oRow.ItemID, oRow.TotalID, 0, 0, 0, oRow.Credit, 0, sDesc, oRow.DocDate, oRow.DocDatePer, oRow.DocDatePer, If(ID IsNot Nothing, ID.Code, ""), "", "", "", "", 0, 0, False, 0, 0, 0, False, "", CDec(0), CDec(0), 0, 0, "", 0, Now.Date, "", "", "", 0, "-1")
                             newRow.SetForeColorNull()
                             newRow.SetBackColorNull()
                             oRow.Credit = 0
@@ -249,15 +254,15 @@ Partial Public Class LedgerPanel
                     End If
                 End If
             Finally
-                ' Only CommandText is restored. The brief-by-date path has already reset
-                ' CommandType to Text itself, and its cleared Parameters stay cleared.
+                ' CommandType is set back too, for a brief-by-date pass whose procedure failed. Its
+                ' cleared Parameters stay cleared.
                 daDocumentGoods.SelectCommand.CommandText = oldText
+                daDocumentGoods.SelectCommand.CommandType = CommandType.Text
             End Try
-            Dim SumCreditValue As Decimal = 0
-            Dim SumDebitValue As Decimal = 0
             If cbSumOfPreviusePage.Checked AndAlso Not AccToolsSettings.UseCombinedReports Then
                 ' Reads exactly two rows, which the query above always returns. The rows are
-                ' matched by their tag column, not by position. Combined reports carry no sums.
+                ' matched by their tag column, not by position. Combined reports took their sums
+                ' above.
                 For i As Integer = 0 To 1
                     Dim row As Object = dtCounter.Rows(i)(2)
                     If row = 3 Then
@@ -398,7 +403,7 @@ Partial Public Class LedgerPanel
                                             ' above. PayTime days are added only when the
                                             ' invoice's person account path equals this row's
                                             ' account path.
-                                            Dim factorObjects As dsFactor.AccFactorDetailRow() = ds.AccFactorDetail.Select("DocItemID=" & row.ID & "" & _
+                                            Dim factorObjects As dsFactor.AccFactorDetailRow() = ds.AccFactorDetail.Select("DocItemID=" & row.ItemID & "" & _
                                                                                                                                     " AND DocItemRelationID=" & row.RelationID _
                                                                                                                                     )
 

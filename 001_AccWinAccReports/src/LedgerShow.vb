@@ -28,9 +28,11 @@ Public Class LedgerShow
         Dim Before As New DataTable
         Dim FilterFull As String = "", FilterBefore As String = "", FilterNoDate As String = ""
         Dim da As New SqlClient.SqlDataAdapter("", SharedData.MainConnection)
-        ' With combined reports the items are the checked companies' lines, with none before them.
+        Dim BeforeDebit As Decimal = 0, BeforeCredit As Decimal = 0
+        ' With combined reports the items are the checked companies' lines, and the sums before
+        ' them are those LoadLedgerData gives.
         If AccToolsSettings.UseCombinedReports Then
-            Items = owner.LoadLedgerData()
+            Items = owner.LoadLedgerData(BeforeDebit, BeforeCredit)
         Else
             ' An account range gives one filter per account; the items of them all go into one list.
             Dim DoAgain As Boolean
@@ -46,7 +48,7 @@ Public Class LedgerShow
             Loop While DoAgain
         End If
 
-        Dim Balance As Decimal = 0, SumDebit As Decimal = 0, SumCredit As Decimal = 0
+        Dim Balance As Decimal = BeforeDebit - BeforeCredit, SumDebit As Decimal = 0, SumCredit As Decimal = 0
         For Each r As DataRow In Before.Rows
             If Not IsDBNull(r(0)) Then Balance += r(0)
             If Not IsDBNull(r(1)) Then Balance -= r(1)
