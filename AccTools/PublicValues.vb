@@ -11,7 +11,7 @@ Public Class PublicValues
     ''' The server's databases as "label,database" texts, the label being the year in the name.
     ''' Year 0 lists them all, any other year the databases whose name holds it.
     ''' </summary>
-    Public Shared Function AccWinDatabSelist(ByVal Year As Integer) As ArrayList
+    Public Shared Function AccWinDatabaseList(ByVal Year As Integer) As ArrayList
         Dim list As New ArrayList
         Dim t As New DataTable
         Using da As New SqlDataAdapter("sp_databases", SharedData.MainConnection)

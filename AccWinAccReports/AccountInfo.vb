@@ -80,7 +80,7 @@ Public Class AccountInfo
                 .Parameters("@DocIDs").Value = DocIds
 
 
-                Dim gr As SqlDataReader
+                Dim reader As SqlDataReader
 
                 For ic As Integer = 0 To TotalID.Length - 1
 
@@ -91,23 +91,23 @@ Public Class AccountInfo
 
                     ' Only the first row is read. Each reader is closed before the next
                     ' ExecuteReader on the same connection.
-                    gr = .ExecuteReader(CommandBehavior.SingleRow)
+                    reader = .ExecuteReader(CommandBehavior.SingleRow)
 
                     ' When no row comes back, that index adds nothing to any total.
-                    If gr.Read Then
-                        txtCredit.Value += gr("Credit")
-                        txtDebit.Value += gr("Debit")
-                        txtCredit2.Value += gr("Credit2")
-                        txtDebit2.Value += gr("Debit2")
+                    If reader.Read Then
+                        txtCredit.Value += reader("Credit")
+                        txtDebit.Value += reader("Debit")
+                        txtCredit2.Value += reader("Credit2")
+                        txtDebit2.Value += reader("Debit2")
                         ' Weighted average. For example, rows with BuyMean 100 and Debit 2, then
                         ' BuyMean 130 and Debit 1, give tmpBuy 330 and Debit 3, so the buy mean is
                         ' 110.
-                        tmpBuy += gr("BuyMean") * gr("Debit")
-                        tmpCredit += gr("SellMean") * gr("Credit")
-                        tmpBuy2 += gr("BuyMean2") * gr("Debit2")
-                        tmpCredit2 += gr("SellMean2") * gr("Credit2")
+                        tmpBuy += reader("BuyMean") * reader("Debit")
+                        tmpCredit += reader("SellMean") * reader("Credit")
+                        tmpBuy2 += reader("BuyMean2") * reader("Debit2")
+                        tmpCredit2 += reader("SellMean2") * reader("Credit2")
                     End If
-                    gr.Close()
+                    reader.Close()
                 Next
                 .Connection.Close()
 

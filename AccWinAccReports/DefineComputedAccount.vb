@@ -23,7 +23,7 @@ Public Class DefineComputedAccount
 
     Public dtAccounts As New AccWinData.dsDoc.AccChequeAccountsDataTable
 
-    Private Sub DocChequeAccounts_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Me.Load
+    Private Sub DefineComputedAccount_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Me.Load
         Dim cnt As Integer = 1
         ' Rows past the existing panels get a new panel first, so the lookups below find "ac" &
         ' cnt.

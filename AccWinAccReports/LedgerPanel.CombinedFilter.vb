@@ -8,10 +8,10 @@ Partial Public Class LedgerPanel
     ''' <summary>
     ''' Index of the next row to take from the filtered account view.
     ''' </summary>
-    Private j As Integer
+    Private NextRowIndex As Integer
 
     ''' <summary>
-    ''' Steps through an account range across repeated calls, using DoNext, j and UseRow as state
+    ''' Steps through an account range across repeated calls, using DoNext, NextRowIndex and UseRow as state
     ''' that lives between calls. On each call UseRow becomes the next account. In range mode the
     ''' result is True while more accounts remain after this one. The call for the last account
     ''' returns False, clears the view filter and still builds filters for that account.
@@ -40,14 +40,14 @@ Partial Public Class LedgerPanel
                 ' An empty range leaves DoNext False, so the single-account branch below runs with
                 ' acAccount's code.
                 DoNext = dsoAcc.AccList.DefaultView.Count > 0
-                j = 0
+                NextRowIndex = 0
             End If
             res = DoNext
         End If
         If DoNext Then
-            UseRow = dsoAcc.AccList.DefaultView(j).Row
-            j += 1
-            If j >= dsoAcc.AccList.DefaultView.Count Then
+            UseRow = dsoAcc.AccList.DefaultView(NextRowIndex).Row
+            NextRowIndex += 1
+            If NextRowIndex >= dsoAcc.AccList.DefaultView.Count Then
                 dsoAcc.AccList.DefaultView.RowFilter = ""
                 DoNext = False
             End If

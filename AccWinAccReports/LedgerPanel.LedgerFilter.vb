@@ -14,15 +14,15 @@ Partial Public Class LedgerPanel
         ' Static locals keep the walk position between calls on the same panel instance. A caller
         ' that stops early leaves the range filter on the view, and the next call goes on with the
         ' next account instead of starting over.
-        Static State As Boolean = False
-        Static I As Integer
+        Static UseMultiAcc As Boolean = False
+        Static LastRowIndex As Integer
         ' Always-true base condition, so every later piece can begin with AND.
         FilterFull = " not TotalID is null "
         Dim CostCenterFilter As String
         Dim ProjectFilter As String
 
 
-        If State = False Then
+        If UseMultiAcc = False Then
             ' A range walk is only set up when acAccount also has a selection, because its Code is
             ' read below without a check.
             If acAccount.SelectedRow IsNot Nothing AndAlso acAccountTo.SelectedRow IsNot Nothing AndAlso (rbTypeNormal.Checked) Then
@@ -40,24 +40,24 @@ Partial Public Class LedgerPanel
                     Case AccTools.AccTypes.BookType.DoubleDetailedLedger
                         SharedData.dsoAccounts.AccList.DefaultView.RowFilter &= " AND DetailID2>0"
                 End Select
-                ' An empty range leaves State False, so this call falls back to the single account
+                ' An empty range leaves UseMultiAcc False, so this call falls back to the single account
                 ' in acAccount.
-                State = SharedData.dsoAccounts.AccList.DefaultView.Count > 0
-                I = 0
+                UseMultiAcc = SharedData.dsoAccounts.AccList.DefaultView.Count > 0
+                LastRowIndex = 0
             End If
         End If
 
 
-        If State = True Then
+        If UseMultiAcc = True Then
             ' Example: a range of three accounts gives calls returning True, True, then False,
             ' each filtering one account.
-            UseRow = SharedData.dsoAccounts.AccList.DefaultView.Item(I).Row
-            I += 1
-            ' After the last account the shared view's filter is cleared and State reset, so the
+            UseRow = SharedData.dsoAccounts.AccList.DefaultView.Item(LastRowIndex).Row
+            LastRowIndex += 1
+            ' After the last account the shared view's filter is cleared and UseMultiAcc reset, so the
             ' next call starts a fresh range.
-            If I >= SharedData.dsoAccounts.AccList.DefaultView.Count Then
+            If LastRowIndex >= SharedData.dsoAccounts.AccList.DefaultView.Count Then
                 SharedData.dsoAccounts.AccList.DefaultView.RowFilter = ""
-                State = False
+                UseMultiAcc = False
 
             End If
         Else
@@ -348,7 +348,7 @@ Partial Public Class LedgerPanel
             ' still cuts at the start date.
             FilterBefore = FilterFull & " AND DocDate <  Convert(datetime,'" & txtDateFrom.DateValue.GeorgianValue.ToString("yyyy/MM/dd") & "', 111)"
         End If
-        Return State
+        Return UseMultiAcc
     End Function
 
 

@@ -58,9 +58,9 @@ Partial Public Class LedgerPanel
         Dim AccountTitle As String = String.Empty
         Dim AccountCode As String = String.Empty
 
-        Dim dateFilter As String = ""
-        Dim detailFilter As String = ""
-        Dim docFilter As String = ""
+        Dim fullFilter As String = ""
+        Dim noDateFilter As String = ""
+        Dim beforeFilter As String = ""
 
         Select Case Type
             Case AccTypes.BookType.RootLedger
@@ -104,7 +104,7 @@ Partial Public Class LedgerPanel
         ' UseRow for that pass, and its result decides whether another pass follows.
         Dim repeatPrint As Boolean = False
         Do
-            repeatPrint = ComputeLedgerFilter(dateFilter, docFilter, detailFilter)
+            repeatPrint = ComputeLedgerFilter(fullFilter, beforeFilter, noDateFilter)
             ' Inside the loop the header account comes from UseRow on each pass, replacing the
             ' values set above.
             If UseRow Is Nothing Then
@@ -132,17 +132,17 @@ Partial Public Class LedgerPanel
                     Exit Try
                 End If
                 If rbDetailed.Checked Then
-                    daDocumentGoods.SelectCommand.CommandText &= " Where " & dateFilter
+                    daDocumentGoods.SelectCommand.CommandText &= " Where " & fullFilter
                 ElseIf rbBrief.Checked Then
                     If cbFullAccount.Checked Then
                         ' Full-account brief groups per document and per full account path.
                         ' The branch below keeps only TotalID and zeroes the lower levels, so
                         ' those rows merge per top-level account.
                         daDocumentGoods.SelectCommand.CommandText = "SELECT ID, Number, UserNumber, DocDate, Flags, 0 as ItemID, TotalID, ControlID, DetailID1, DetailID2,IsPermanent, " & _
-                          "Sum(Credit) as Credit, Sum(Debit) as Debit, 'به شــرح سنـد' as Description, dbo.FARSI_DATE2(DocDate) as DocDatePer, 0 as Selected FROM AccDocumentGoodsPhase2 WITH(NOLOCK) Where " & dateFilter & " GROUP BY dbo.IsZero(Credit), ID, Number, UserNumber, DocDate, TotalID, ControlID, DetailID1, DetailID2, Flags, IsPermanent order by number, Debit desc"
+                          "Sum(Credit) as Credit, Sum(Debit) as Debit, 'به شــرح سنـد' as Description, dbo.FARSI_DATE2(DocDate) as DocDatePer, 0 as Selected FROM AccDocumentGoodsPhase2 WITH(NOLOCK) Where " & fullFilter & " GROUP BY dbo.IsZero(Credit), ID, Number, UserNumber, DocDate, TotalID, ControlID, DetailID1, DetailID2, Flags, IsPermanent order by number, Debit desc"
                     Else
                         daDocumentGoods.SelectCommand.CommandText = "SELECT ID, Number, UserNumber, DocDate, Flags, 0 as ItemID, TotalID, 0 as ControlID, 0 as DetailID1, 0 as DetailID2,IsPermanent, " & _
-                          "Sum(Credit) as Credit, Sum(Debit) as Debit, 'به شــرح سنـد' as Description, dbo.FARSI_DATE2(DocDate) as DocDatePer, 0 as Selected FROM AccDocumentGoodsPhase2 WITH(NOLOCK) Where " & dateFilter & " GROUP BY dbo.IsZero(Credit), ID, Number, UserNumber, DocDate, TotalID, Flags, IsPermanent order by number, Debit desc"
+                          "Sum(Credit) as Credit, Sum(Debit) as Debit, 'به شــرح سنـد' as Description, dbo.FARSI_DATE2(DocDate) as DocDatePer, 0 as Selected FROM AccDocumentGoodsPhase2 WITH(NOLOCK) Where " & fullFilter & " GROUP BY dbo.IsZero(Credit), ID, Number, UserNumber, DocDate, TotalID, Flags, IsPermanent order by number, Debit desc"
 
                     End If
                 ElseIf rbBriefByDate.Checked Then
@@ -174,7 +174,7 @@ Partial Public Class LedgerPanel
                     daDocumentGoods.SelectCommand.CommandType = CommandType.Text
 
                     daDocumentGoods.SelectCommand.CommandText = "SELECT 0 as ID, Min(UserNumber) as Number, 0 as UserNumber, TempDate as Docdate, Flags, 0 as ItemID, TotalID, 0 as ControlID, 0 as DetailID1, 0 as DetailID2,IsPermanent, " & _
-                      "Sum(Credit) as Credit, Sum(Debit) as Debit, 'به شــرح سنـد' as Description, dbo.FARSI_DATE2(TempDate) as DocDatePer, 0 as Selected FROM AccDocumentGoodsPhase2 WITH(NOLOCK) Where " & dateFilter & " GROUP BY dbo.IsZero(Credit), TempNumber, TempDate, TotalID, Flags, IsPermanent order by number"
+                      "Sum(Credit) as Credit, Sum(Debit) as Debit, 'به شــرح سنـد' as Description, dbo.FARSI_DATE2(TempDate) as DocDatePer, 0 as Selected FROM AccDocumentGoodsPhase2 WITH(NOLOCK) Where " & fullFilter & " GROUP BY dbo.IsZero(Credit), TempNumber, TempDate, TotalID, Flags, IsPermanent order by number"
                 End If
 
 
@@ -186,8 +186,8 @@ Partial Public Class LedgerPanel
                 ' even with no matches. The constant 3 or 4 keeps the two rows distinct so
                 ' UNION does not merge them, and it tags credit versus debit because UNION
                 ' order is not fixed.
-                daDocumentGoods.SelectCommand.CommandText = "SELECT SUM(Credit) AS ValueSum, COUNT(*) AS ValueCount, 3 FROM dbo.AccDocumentGoods WITH(NOLOCK) WHERE (Credit > 0) AND " & docFilter & _
-                  " UNION SELECT SUM(Debit) AS ValueSum, COUNT(*) AS ValueCount, 4 FROM dbo.AccDocumentGoods WITH(NOLOCK) WHERE (Debit > 0) AND " & docFilter
+                daDocumentGoods.SelectCommand.CommandText = "SELECT SUM(Credit) AS ValueSum, COUNT(*) AS ValueCount, 3 FROM dbo.AccDocumentGoods WITH(NOLOCK) WHERE (Credit > 0) AND " & beforeFilter & _
+                  " UNION SELECT SUM(Debit) AS ValueSum, COUNT(*) AS ValueCount, 4 FROM dbo.AccDocumentGoods WITH(NOLOCK) WHERE (Debit > 0) AND " & beforeFilter
 
                 daDocumentGoods.Fill(dtCounter)
 
@@ -207,13 +207,13 @@ Partial Public Class LedgerPanel
                     While rCount > 0
                         rCount -= 1
                         Dim oRow As dsReports.AccDocumentGoodsRow = aTable(rCount)
-                        Dim ID As dsAccounts.AccListRow
+                        Dim Account As dsAccounts.AccListRow
                         Dim sDesc As String = ""
-                        ID = SharedData.FindAccListRow(oRow.TotalID, oRow.ControlID, oRow.DetailID1, oRow.DetailID2, False, True)
+                        Account = SharedData.FindAccListRow(oRow.TotalID, oRow.ControlID, oRow.DetailID1, oRow.DetailID2, False, True)
                         ' The account code in parentheses goes through Language.StandardText
                         ' so digit shapes follow the ChangeDigitShapes setting. Rows with no
                         ' matching account keep an empty description prefix.
-                        If ID IsNot Nothing Then sDesc = Language.StandardText("(" & ID.Code.Trim & ") ", False, SharedData.AppConfig.Global.ChangeDigitShapes) & ID.Title
+                        If Account IsNot Nothing Then sDesc = Language.StandardText("(" & Account.Code.Trim & ") ", False, SharedData.AppConfig.Global.ChangeDigitShapes) & Account.Title
                         If Type = AccTypes.BookType.JounalLedger Then
                             If SharedData.AppConfig.Global.ShowConstDescInJournal Then
                                 sDesc &= " - " & ItemShowDesc
@@ -229,7 +229,7 @@ Partial Public Class LedgerPanel
                         ' from being counted twice.
                         If oRow.Credit <> 0 AndAlso oRow.Debit <> 0 Then
                             Dim newRow As dsReports.AccDocumentGoodsRow
-                            newRow = aTable.AddAccDocumentGoodsRow(oRow.ID, oRow.Number, oRow.UserNumber, oRow.DocDate, oRow.Flags, oRow.IsPermanent, oRow.ItemID, oRow.TotalID, 0, 0, 0, oRow.Credit, 0, sDesc, oRow.DocDate, oRow.DocDatePer, oRow.DocDatePer, If(ID IsNot Nothing, ID.Code, ""), "", "", "", "", 0, 0, False, 0, 0, 0, False, "", CDec(0), CDec(0), 0, 0, "", 0, Now.Date, "", "", "", 0, "-1")
+                            newRow = aTable.AddAccDocumentGoodsRow(oRow.ID, oRow.Number, oRow.UserNumber, oRow.DocDate, oRow.Flags, oRow.IsPermanent, oRow.ItemID, oRow.TotalID, 0, 0, 0, oRow.Credit, 0, sDesc, oRow.DocDate, oRow.DocDatePer, oRow.DocDatePer, If(Account IsNot Nothing, Account.Code, ""), "", "", "", "", 0, 0, False, 0, 0, 0, False, "", CDec(0), CDec(0), 0, 0, "", 0, Now.Date, "", "", "", 0, "-1")
                             newRow.SetForeColorNull()
                             newRow.SetBackColorNull()
                             oRow.Credit = 0
@@ -242,13 +242,13 @@ Partial Public Class LedgerPanel
                         For Each row As dsReports.AccDocumentGoodsRow In aTable
                             ' Rows without a positive TotalID keep their original description.
                             If row.TotalID <= 0 Then Continue For
-                            Dim ID As dsAccounts.AccListRow = SharedData.FindAccListRow(row.TotalID, row.ControlID, row.DetailID1, row.DetailID2, True, False)
-                            If ID Is Nothing Then Continue For
+                            Dim Account As dsAccounts.AccListRow = SharedData.FindAccListRow(row.TotalID, row.ControlID, row.DetailID1, row.DetailID2, True, False)
+                            If Account Is Nothing Then Continue For
                             If SharedData.AppConfig.Global.ShowDocDescInJournal Then
                                 ' CodeSeparator is replaced with "-" in the printed code.
-                                row.Description = "(" & ID.Code.Replace(CodeSeparator, "-") & ") " & ID.Title & " - " & row.Description
+                                row.Description = "(" & Account.Code.Replace(CodeSeparator, "-") & ") " & Account.Title & " - " & row.Description
                             Else
-                                row.Description = "(" & ID.Code.Replace(CodeSeparator, "-") & ") " & ID.Title
+                                row.Description = "(" & Account.Code.Replace(CodeSeparator, "-") & ") " & Account.Title
                             End If
                         Next
                     End If
@@ -264,15 +264,15 @@ Partial Public Class LedgerPanel
                 ' matched by their tag column, not by position. Combined reports took their sums
                 ' above.
                 For i As Integer = 0 To 1
-                    Dim row As Object = dtCounter.Rows(i)(2)
-                    If row = 3 Then
+                    Dim tag As Object = dtCounter.Rows(i)(2)
+                    If tag = 3 Then
                         ' SUM over zero matching rows gives NULL, which arrives as DBNull.
                         If dtCounter.Rows(i)(0) Is DBNull.Value Then
                             SumCreditValue = CDec(0)
                         Else
                             SumCreditValue = CDec(dtCounter.Rows(i)(0))
                         End If
-                    ElseIf row = 4 Then
+                    ElseIf tag = 4 Then
                         If dtCounter.Rows(i)(0) Is DBNull.Value Then
                             SumDebitValue = CDec(0)
                         Else

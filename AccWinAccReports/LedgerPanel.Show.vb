@@ -18,7 +18,7 @@ Partial Public Class LedgerPanel
         Cursor = Cursors.WaitCursor
 
         ' With cbCurYear unchecked, 0 is passed in place of the current year.
-        DBList = AccTools.PublicValues.AccWinDatabSelist(IIf(cbCurYear.Checked, CurYear, 0))
+        DBList = AccTools.PublicValues.AccWinDatabaseList(IIf(cbCurYear.Checked, CurYear, 0))
         pnlList.Controls.Clear()
 
         For j As Integer = 0 To DBList.Count - 1

@@ -235,8 +235,8 @@ Public Class AccToolsTests
 
     <Test>
     Public Sub YearListsThatYearsDatabases()
-        Assert.AreEqual(New Object() {"1402,AccWin 1402"}, PublicValues.AccWinDatabSelist(1402).ToArray)
-        CollectionAssert.IsSubsetOf(New Object() {"1402,AccWin 1402", "1403,AccWin 1403"}, PublicValues.AccWinDatabSelist(0))
+        Assert.AreEqual(New Object() {"1402,AccWin 1402"}, PublicValues.AccWinDatabaseList(1402).ToArray)
+        CollectionAssert.IsSubsetOf(New Object() {"1402,AccWin 1402", "1403,AccWin 1403"}, PublicValues.AccWinDatabaseList(0))
     End Sub
 
     <Test>
