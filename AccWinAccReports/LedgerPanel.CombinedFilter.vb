@@ -245,7 +245,6 @@ Partial Public Class LedgerPanel
             ' ")))" ends the inner select, the SellFactorID subquery and the group opened before
             ' the first ItemID.
             Filter1 &= "       OR ItemID in (Select DocItemID from AccSellFactorTrucks WITH(NOLOCK) where SellFactorID in (Select ID from AccSellFactor WITH(NOLOCK) WHERE OrderTotalID=" & accs.TotalID & " AND OrderControlID=" & accs.ControlID & " AND OrderDetailID1=" & accs.DetailID1 & " AND OrderDetailID2=" & accs.DetailID2 & " )))"
-            accs = Nothing
         End If
 
         If cbPermanent.Checked Then

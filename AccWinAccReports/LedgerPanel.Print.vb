@@ -229,7 +229,7 @@ Partial Public Class LedgerPanel
                         ' from being counted twice.
                         If oRow.Credit <> 0 AndAlso oRow.Debit <> 0 Then
                             Dim newRow As dsReports.AccDocumentGoodsRow
-                            newRow = aTable.AddAccDocumentGoodsRow(oRow.ID, oRow.Number, oRow.UserNumber, oRow.DocDate, oRow.Flags, oRow.IsPermanent, oRow.ItemID, oRow.TotalID, 0, 0, 0, oRow.Credit, 0, sDesc, oRow.DocDate, oRow.DocDatePer, oRow.DocDatePer, If(Account IsNot Nothing, Account.Code, ""), "", "", "", "", 0, 0, False, 0, 0, 0, False, "", CDec(0), CDec(0), 0, 0, "", 0, Now.Date, "", "", "", 0, "-1")
+                            newRow = aTable.AddAccDocumentGoodsRow(oRow.ID, oRow.Number, oRow.UserNumber, oRow.DocDate, oRow.Flags, oRow.IsPermanent, oRow.ItemID, oRow.TotalID, 0, 0, 0, oRow.Credit, 0, sDesc, oRow.DocDate, oRow.DocDatePer, oRow.DocDatePer, If(Account IsNot Nothing, Account.Code, ""), "", "", "", "", 0, 0, False, 0, 0, 0, False, "", 0, 0, 0, 0, "", 0, Now.Date, "", "", "", 0, "-1")
                             newRow.SetForeColorNull()
                             newRow.SetBackColorNull()
                             oRow.Credit = 0
@@ -268,13 +268,13 @@ Partial Public Class LedgerPanel
                     If tag = 3 Then
                         ' SUM over zero matching rows gives NULL, which arrives as DBNull.
                         If dtCounter.Rows(i)(0) Is DBNull.Value Then
-                            SumCreditValue = CDec(0)
+                            SumCreditValue = 0
                         Else
                             SumCreditValue = CDec(dtCounter.Rows(i)(0))
                         End If
                     ElseIf tag = 4 Then
                         If dtCounter.Rows(i)(0) Is DBNull.Value Then
-                            SumDebitValue = CDec(0)
+                            SumDebitValue = 0
                         Else
                             SumDebitValue = CDec(dtCounter.Rows(i)(0))
                         End If

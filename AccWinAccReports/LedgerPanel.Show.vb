@@ -62,37 +62,37 @@ Partial Public Class LedgerPanel
         Panel7.Visible = True
         Panel8.Visible = True
 
-        ' Reports is a bitmask with two bits per book type: the lower bit allows Show and the next
-        ' bit allows Print. DK uses 1/2, DM 4/8, DT 16/32, DTT 64/128 and DRoz 256/512.
+        ' Reports is a bitmask with two bits per book type: the lower bit (its Access value) allows
+        ' Show and the next bit allows Print.
         Select Case Me._Type
             Case AccTools.AccTypes.BookType.RootLedger
-                btnPrint.Enabled = ((CLng(AccTools.PublicValues.CurUser.Access.Reports) And 2) > 0)
-                btnShow.Enabled = ((CLng(AccTools.PublicValues.CurUser.Access.Reports) And 1) > 0)
+                btnPrint.Enabled = ((AccTools.PublicValues.CurUser.Access.Reports And 2) > 0)
+                btnShow.Enabled = ((AccTools.PublicValues.CurUser.Access.Reports And AccTools.Access.RootLedgerReports) > 0)
                 Me.Text = "  تهیه دفتر كل"
-                ' SelectionLevel follows the book type: 1 for DK up to 4 for DTT.
-                acAccount.SelectionLevel = 1
-                acAccountTo.SelectionLevel = 1
+                ' SelectionLevel follows the book type.
+                acAccount.SelectionLevel = AccTools.ListLevel.Level1
+                acAccountTo.SelectionLevel = AccTools.ListLevel.Level1
             Case AccTools.AccTypes.BookType.CommonLedger
-                btnPrint.Enabled = ((CLng(AccTools.PublicValues.CurUser.Access.Reports) And 8) > 0)
-                btnShow.Enabled = ((CLng(AccTools.PublicValues.CurUser.Access.Reports) And 4) > 0)
+                btnPrint.Enabled = ((AccTools.PublicValues.CurUser.Access.Reports And 8) > 0)
+                btnShow.Enabled = ((AccTools.PublicValues.CurUser.Access.Reports And AccTools.Access.CommonLedgerReports) > 0)
                 Me.Text = "  تهیه دفتر معین"
-                acAccount.SelectionLevel = 2
-                acAccountTo.SelectionLevel = 2
+                acAccount.SelectionLevel = AccTools.ListLevel.Level2
+                acAccountTo.SelectionLevel = AccTools.ListLevel.Level2
             Case AccTools.AccTypes.BookType.DetailedLedger
-                btnPrint.Enabled = ((CLng(AccTools.PublicValues.CurUser.Access.Reports) And 32) > 0)
-                btnShow.Enabled = ((CLng(AccTools.PublicValues.CurUser.Access.Reports) And 16) > 0)
+                btnPrint.Enabled = ((AccTools.PublicValues.CurUser.Access.Reports And 32) > 0)
+                btnShow.Enabled = ((AccTools.PublicValues.CurUser.Access.Reports And AccTools.Access.DetailedLedgerReports) > 0)
                 Me.Text = "  تهیه دفتر تفصیلی"
-                acAccount.SelectionLevel = 3
-                acAccountTo.SelectionLevel = 3
+                acAccount.SelectionLevel = AccTools.ListLevel.Level3
+                acAccountTo.SelectionLevel = AccTools.ListLevel.Level3
             Case AccTools.AccTypes.BookType.DoubleDetailedLedger
-                btnPrint.Enabled = ((CLng(AccTools.PublicValues.CurUser.Access.Reports) And 128) > 0)
-                btnShow.Enabled = ((CLng(AccTools.PublicValues.CurUser.Access.Reports) And 64) > 0)
+                btnPrint.Enabled = ((AccTools.PublicValues.CurUser.Access.Reports And 128) > 0)
+                btnShow.Enabled = ((AccTools.PublicValues.CurUser.Access.Reports And AccTools.Access.DoubleDetailedLedgerReports) > 0)
                 Me.Text = "  تهیه دفتر تفصیلی در تفصیلی"
-                acAccount.SelectionLevel = 4
-                acAccountTo.SelectionLevel = 4
+                acAccount.SelectionLevel = AccTools.ListLevel.Level4
+                acAccountTo.SelectionLevel = AccTools.ListLevel.Level4
             Case AccTools.AccTypes.BookType.JounalLedger
-                btnPrint.Enabled = ((CLng(AccTools.PublicValues.CurUser.Access.Reports) And 512) > 0)
-                btnShow.Enabled = ((CLng(AccTools.PublicValues.CurUser.Access.Reports) And 256) > 0)
+                btnPrint.Enabled = ((AccTools.PublicValues.CurUser.Access.Reports And 512) > 0)
+                btnShow.Enabled = ((AccTools.PublicValues.CurUser.Access.Reports And AccTools.Access.JournalLedgerReports) > 0)
                 Me.Text = "  تهیه دفتر روزنامه"
                 ' The journal book has no account or goods filter, so those pickers are disabled
                 ' and their panels hidden.

@@ -7,7 +7,6 @@ Public Class PaperMargins
             ' Millimetres map 1:1 to pixels, so A3 (297 x 420) gives a 297 x 420 preview.
             pnlPaper.Size = New Size(txtWidth.Value, txtHeight.Value)
             pnlPaper.Padding = New Windows.Forms.Padding(CInt(txtLeft.Value), CInt(txtUp.Value), CInt(txtRight.Value), CInt(txtDown.Value))
-            Dim w As Integer = Me.ClientSize.Width
 
             If Me.Top < 0 Then Me.Top = 0
             Label2.Location = New Point(CInt(100 + txtWidth.Value), 177)
