@@ -6,10 +6,6 @@ Partial Public Class LedgerPanel
     'Required by the Windows Form Designer
     Private components As System.ComponentModel.IContainer
 
-    ''' <summary>
-    ''' With WithEvents, Handles clauses attach to whatever instance the field holds. Assigning a
-    ''' new control to the field moves those handlers to it and detaches them from the old one.
-    ''' </summary>
     Friend WithEvents Label7 As System.Windows.Forms.Label
     Friend WithEvents Label8 As System.Windows.Forms.Label
     Friend WithEvents acGoodsType As AccTools.AccAccountFull
@@ -25,10 +21,6 @@ Partial Public Class LedgerPanel
     Friend WithEvents Label6 As System.Windows.Forms.Label
     Friend WithEvents txtDateNow As AccTools.AccDateFull
     Friend WithEvents cbCurYear As System.Windows.Forms.CheckBox
-    ''' <summary>
-    ''' A Windows Forms Timer ticks on the UI thread, so a tick handler can read and set these
-    ''' controls without Invoke. A slow tick handler also freezes the window while it runs.
-    ''' </summary>
     Friend WithEvents Timer1 As System.Windows.Forms.Timer
     Friend WithEvents pnlList As System.Windows.Forms.Panel
     Friend WithEvents RadioButton1 As System.Windows.Forms.RadioButton
@@ -53,35 +45,14 @@ Partial Public Class LedgerPanel
     Friend WithEvents tcMain As System.Windows.Forms.TabControl
     Friend WithEvents tpMain As System.Windows.Forms.TabPage
 
-    ''' <summary>
-    ''' Until assigned, this holds Date.MinValue, so a check against it has to treat that value as
-    ''' "no date yet".
-    ''' </summary>
     Public LastDocDate As Date
-    ''' <summary>
-    ''' This stays Nothing until assigned, so indexing it before then throws.
-    ''' </summary>
     Private _PreSelectItems() As Long  '0=DocNo 1=AccID 2=DetailID
     Private _Type As AccTools.AccTypes.BookType
-    ''' <summary>
-    ''' The elements are untyped Object, so each read needs a cast, and a wrong cast fails only at
-    ''' run time. The list is Nothing until created.
-    ''' </summary>
     Private DBList As ArrayList
-    ''' <summary>
-    ''' This is zero until set, so code that reads it first sees year 0.
-    ''' </summary>
     Private CurYear As Integer
 
-    ''' <summary>
-    ''' RaiseEvent does nothing when no handler is attached, so raising ShowDocument with no
-    ''' subscribers is harmless. Handlers must match the LedgerShow.ShowDocHandler signature.
-    ''' </summary>
     Public Event ShowDocument As LedgerShow.ShowDocHandler
 
-    ''' <summary>
-    ''' This is Nothing until a row is assigned, so it must be checked before its fields are read.
-    ''' </summary>
     Private UseRow As DataRow
 
 End Class
