@@ -112,54 +112,54 @@ Public Class DefineComputedAccount
 
 
     Private Sub btnAddControl_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnAddControl.Click
-        Dim ac01 As New AccAccountFull
-        Dim txtValue01 As New AccNumber2
-        Dim txtPercent01 As New AccNumber2
-        Dim Panel01 As New Panel
-        Dim Label01 As New Label
-        Dim cb01 As New ComboBox
+        Dim acNew As New AccAccountFull
+        Dim txtValueNew As New AccNumber2
+        Dim txtPercentNew As New AccNumber2
+        Dim pnlNew As New Panel
+        Dim lblNew As New Label
+        Dim cbNew As New ComboBox
 
         ' The new number is computed before the panel is added, so these names continue the
         ' sequence.
-        ac01.Name = "ac" & (pnlMain.Controls.Count + 1)
-        txtValue01.Name = "txtValue" & (pnlMain.Controls.Count + 1)
-        txtPercent01.Name = "txtPercent" & (pnlMain.Controls.Count + 1)
-        Panel01.Name = "pnl" & (pnlMain.Controls.Count + 1)
-        Label01.Text = CStr(pnlMain.Controls.Count + 1)
-        Label01.Dock = DockStyle.Right
-        txtValue01.Dock = DockStyle.Left
-        txtPercent01.Dock = DockStyle.Right
-        ac01.Dock = DockStyle.Fill
+        acNew.Name = "ac" & (pnlMain.Controls.Count + 1)
+        txtValueNew.Name = "txtValue" & (pnlMain.Controls.Count + 1)
+        txtPercentNew.Name = "txtPercent" & (pnlMain.Controls.Count + 1)
+        pnlNew.Name = "pnl" & (pnlMain.Controls.Count + 1)
+        lblNew.Text = CStr(pnlMain.Controls.Count + 1)
+        lblNew.Dock = DockStyle.Right
+        txtValueNew.Dock = DockStyle.Left
+        txtPercentNew.Dock = DockStyle.Right
+        acNew.Dock = DockStyle.Fill
 
-        Panel01.Dock = DockStyle.Top
-        Panel01.Height = pnl01.Height
-        Label01.Width = Me.Label01.Width
-        Label01.Font = Me.Label01.Font
-        txtValue01.Width = Me.txtValue01.Width
-        txtValue01.ReadOnly = True
-        txtValue01.TabStop = False
-        cb01.Name = "cb" & (pnlMain.Controls.Count + 1)
-        cb01.Dock = DockStyle.Left
-        cb01.Items.AddRange(New Object() {"مانده", "بدهكار", "بستانكار"})
-        cb01.Size = New Drawing.Size(90, 27)
-        cb01.Text = "بدهكار"
+        pnlNew.Dock = DockStyle.Top
+        pnlNew.Height = pnl01.Height
+        lblNew.Width = Me.Label01.Width
+        lblNew.Font = Me.Label01.Font
+        txtValueNew.Width = Me.txtValue01.Width
+        txtValueNew.ReadOnly = True
+        txtValueNew.TabStop = False
+        cbNew.Name = "cb" & (pnlMain.Controls.Count + 1)
+        cbNew.Dock = DockStyle.Left
+        cbNew.Items.AddRange(New Object() {"مانده", "بدهكار", "بستانكار"})
+        cbNew.Size = New Drawing.Size(90, 27)
+        cbNew.Text = "بدهكار"
 
-        txtPercent01.Value = 100
-        txtPercent01.Width = Me.txtPercent01.Width
-        AddHandler txtValue01.Validated, AddressOf txtValue01_Validated
-        AddHandler txtPercent01.Validated, AddressOf txtValue01_Validated
+        txtPercentNew.Value = 100
+        txtPercentNew.Width = Me.txtPercent01.Width
+        AddHandler txtValueNew.Validated, AddressOf txtValue01_Validated
+        AddHandler txtPercentNew.Validated, AddressOf txtValue01_Validated
 
-        Panel01.Controls.Add(ac01)
-        Panel01.Controls.Add(txtValue01)
-        Panel01.Controls.Add(txtPercent01)
-        Panel01.Controls.Add(Label01)
-        Panel01.Controls.Add(cb01)
+        pnlNew.Controls.Add(acNew)
+        pnlNew.Controls.Add(txtValueNew)
+        pnlNew.Controls.Add(txtPercentNew)
+        pnlNew.Controls.Add(lblNew)
+        pnlNew.Controls.Add(cbNew)
         pnlMain.SuspendLayout()
-        pnlMain.Controls.Add(Panel01)
+        pnlMain.Controls.Add(pnlNew)
         ' With top docking, index 0 docks last, so the new row appears below the existing ones.
-        pnlMain.Controls.SetChildIndex(Panel01, 0)
+        pnlMain.Controls.SetChildIndex(pnlNew, 0)
         pnlMain.ResumeLayout()
-        pnlMain.ScrollControlIntoView(Panel01)
+        pnlMain.ScrollControlIntoView(pnlNew)
         btnAddControl.Text = "ایجاد فضا برای حساب شماره " & pnlMain.Controls.Count + 1
         If pnlMain.Controls.Count >= 50 Then
             btnAddControl.Text = "حداكثر 50 حساب قابل قبول است!"

@@ -4,15 +4,15 @@ Partial Public Class LedgerPanel
     Private Sub cbCurYear_CheckedChanged(sender As System.Object, e As System.EventArgs) Handles cbCurYear.CheckedChanged
         ' Without combined reports nothing changes, and CurYear keeps its value.
         If AccTools.AccToolsSettings.UseCombinedReports Then
-            Dim CurGroup As Integer = 1385
-            Dim gr As String() = AccTools.SharedData.MainConnection.Database.Split(" "c)
+            Dim DatabaseYear As Integer = 1385
+            Dim NameWords As String() = AccTools.SharedData.MainConnection.Database.Split(" "c)
             ' The last space-separated word of the database name is taken as the year if numeric,
             ' else 1385 stays; e.g. "Acc 1390" gives 1390. Split always returns at least one
             ' element, so the index is valid.
-            If gr.Length > 1 And IsNumeric(gr(gr.Length - 1)) Then CurGroup = Integer.Parse(gr(gr.Length - 1))
-            cbCurYear.Text = "فقط سال " & CurGroup
+            If NameWords.Length > 1 And IsNumeric(NameWords(NameWords.Length - 1)) Then DatabaseYear = Integer.Parse(NameWords(NameWords.Length - 1))
+            cbCurYear.Text = "فقط سال " & DatabaseYear
             If cbCurYear.Checked Then
-                CurYear = CurGroup
+                CurYear = DatabaseYear
             Else
                 CurYear = 0
             End If
